@@ -1,0 +1,468 @@
+namespace vbskpro {
+
+  /// <summary>
+  /// Hidden, dual, OLE Automation interface that attaches an _ISubclass sink to window messages. It
+  /// is not a dispatch-only interface, so calls bind through the vtable and the methods must stay
+  /// in type-library order. Reordering, inserting or removing a member shifts every later slot and
+  /// calls the wrong native function.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEC9-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  public interface _GSubclass {
+    /// <summary>
+    /// Registers iwp to receive iMsg for the window hwnd. The sink is passed by ref, as the type
+    /// library declares it. The component decides which messages reach the sink, so a sink only
+    /// sees messages it was attached for.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809345)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AttachMessage([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref vbskpro._ISubclass iwp, [System.Runtime.InteropServices.In] int hwnd, [System.Runtime.InteropServices.In] int iMsg);
+    
+    /// <summary>
+    /// Takes the same triple as AttachMessage. Detaching must name the same sink, window and
+    /// message that were attached.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809346)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void DetachMessage([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref vbskpro._ISubclass iwp, [System.Runtime.InteropServices.In] int hwnd, [System.Runtime.InteropServices.In] int iMsg);
+    
+    /// <summary>
+    /// Forwards a message to the window procedure that was in place before subclassing. The return
+    /// value is that procedure's result. A WindowProc that handles a message only partly passes it
+    /// on through here.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809347)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int CallOldWindowProc([System.Runtime.InteropServices.In] int hwnd, [System.Runtime.InteropServices.In] int iMsg, [System.Runtime.InteropServices.In] int wParam, [System.Runtime.InteropServices.In] int lParam);
+  }
+  
+  /// <summary>
+  /// Callback interface the caller implements to receive the window messages attached through
+  /// _GSubclass. Its single method occupies the first custom vtable slot, so the signature must
+  /// match the type library exactly.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEBA-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  public interface _ISubclass {
+    /// <summary>
+    /// Return the value the message expects as its result. For messages the handler does not
+    /// consume, return the result of CallOldWindowProc.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809344)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int WindowProc([System.Runtime.InteropServices.In] int hwnd, [System.Runtime.InteropServices.In] int iMsg, [System.Runtime.InteropServices.In] int wParam, [System.Runtime.InteropServices.In] int lParam);
+  }
+  
+  /// <summary>
+  /// Main skinning interface. It is dual, so vtable order follows the type library and no member
+  /// may be reordered. Each property is a get_/set_ pair sharing one DispId. Setters take the value
+  /// by ref because the type library declares the argument ByRef. Callers pass a local variable,
+  /// and the component may write back through it.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEBD-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  public interface _Skinner {
+    /// <summary>
+    /// Keeps the skinned window above other windows while true.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027130)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_AlwaysOnTop([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027130)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    bool get_AlwaysOnTop();
+    
+    /// <summary>
+    /// The title-bar skin, chosen independently of BodySkin.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027129)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_TitleBarSkin([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref vbskpro.skTitleBarSkinConstants p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027129)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    vbskpro.skTitleBarSkinConstants get_TitleBarSkin();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027128)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_BodySkin([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref vbskpro.skBodySkinConstants p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027128)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    vbskpro.skBodySkinConstants get_BodySkin();
+    
+    /// <summary>
+    /// OLE_COLOR is carried as a 32-bit unsigned value, not System.Drawing.Color. Convert with
+    /// ColorTranslator.ToOle and FromOle to keep system-colour values intact.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027127)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_TitleBarForeColor([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.ComAliasNameAttribute("stdole.OLE_COLOR")] ref uint p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027127)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.ComAliasNameAttribute("stdole.OLE_COLOR")]
+    uint get_TitleBarForeColor();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027126)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_BodyForeColor([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.ComAliasNameAttribute("stdole.OLE_COLOR")] ref uint p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027126)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.ComAliasNameAttribute("stdole.OLE_COLOR")]
+    uint get_BodyForeColor();
+    
+    /// <summary>
+    /// Marked FUiDefault, so this is the property a designer treats as the default. It shares its
+    /// DispId with get_Skin below.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027125)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)512)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_Skin([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref vbskpro.skSkinConstants p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027125)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)512)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    vbskpro.skSkinConstants get_Skin();
+    
+    /// <summary>
+    /// DispId -552 is the standard DISPID_ABOUTBOX, which hosts use to show the About box. It is
+    /// hidden from browsing.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(-552)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void About();
+    
+    /// <summary>
+    /// FNonBrowsable: usable from code but not listed by property browsers. The picture is passed
+    /// as an interface reference, by ref.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027096)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_FormIcon([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref stdole.StdPicture p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027096)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+    stdole.StdPicture get_FormIcon();
+    
+    /// <summary>
+    /// Hidden string property marshalled as a BSTR. A null string crosses as a null BSTR.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027095)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_Licencia();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027095)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_Licencia([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    /// <summary>
+    /// Opens the skin-selection dialog. The ChSD_ properties below configure that dialog, so set
+    /// them before calling this. Help clicks inside the dialog arrive as the
+    /// ChangeSkinDialogHelpClick event.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809539)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ShowChangeSkinDialog();
+    
+    /// <summary>
+    /// Persists the current settings to the registry. Changes made after this call are not saved
+    /// until it is called again.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809540)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void SaveValuesToRegistry();
+    
+    /// <summary>
+    /// Returns the current skin as a picture object. The caller owns the returned COM reference.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1610809541)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
+    stdole.StdPicture ExtractSkinPicture();
+    
+    /// <summary>
+    /// Int flags controlling what the user may change in the dialog. The individual bit meanings
+    /// come from the component.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027090)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int get_ChSD_UserAvailableOptions();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027090)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_UserAvailableOptions([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref int p0);
+    
+    /// <summary>
+    /// When true, the dialog shows a help button. How it acts is governed by
+    /// ChSD_HelpButtonBehavior.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027089)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    bool get_ChSD_ShowHelpButton();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027089)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_ShowHelpButton([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027088)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    int get_ChSD_HelpButtonBehavior();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027088)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_HelpButtonBehavior([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref int p0);
+    
+    /// <summary>
+    /// The ChSD_ caption properties set the text of individual dialog controls. All are BSTRs
+    /// passed by ref on set.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027087)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_FormCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027087)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_FormCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027086)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_ManualSetFrameCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027086)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_ManualSetFrameCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027085)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_TitleBarSkinComboBoxCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027085)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_TitleBarSkinComboBoxCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_TitleBarForeColorSetCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_TitleBarForeColorSetCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027083)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_BodySkinComboBoxCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027083)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_BodySkinComboBoxCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027082)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_BodyForeColorSetCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027082)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_BodyForeColorSetCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_ChangeForeColorCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_ChangeForeColorCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_SaveToFileCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_SaveToFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_LoadFromFileCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027079)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_LoadFromFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_UseSkinFileCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_UseSkinFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_OkCommandButtonCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027077)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_OkCommandButtonCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_CancelCommandButtonCaption();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_CancelCommandButtonCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    /// <summary>
+    /// Folder the dialog uses for skin files. ChSD_SaveSkinsFolder decides whether a folder chosen
+    /// there is kept.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
+    string get_ChSD_SkinsFolder();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_SkinsFolder([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027074)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    bool get_ChSD_SaveSkinsFolder();
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027074)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void set_ChSD_SaveSkinsFolder([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
+  }
+  
+  /// <summary>
+  /// Dispatch-only source interface for timer events. It is hidden and non-extensible, and events
+  /// are matched by DispId rather than by slot.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCECC-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4240)]
+  [System.Runtime.InteropServices.InterfaceTypeAttribute((System.Int16)2)]
+  public interface __CTimer {
+    /// <summary>
+    /// PreserveSig: the event is invoked without HRESULT-to-exception translation, as event sinks
+    /// require.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ThatTime();
+  }
+  
+  /// <summary>
+  /// Delegate for the ThatTime event. It takes no arguments, matching the source method.
+  /// </summary>
+  [System.Runtime.InteropServices.ComVisible(false)]
+  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
+  public delegate void __CTimer_ThatTimeEventHandler();
+  
+  /// <summary>
+  /// Dispatch-only source interface for the skinner's events. Sinks are matched by DispId 1 to 3,
+  /// so these ids must not change.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4240)]
+  [System.Runtime.InteropServices.InterfaceTypeAttribute((System.Int16)2)]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEC2-B522-11D6-82C2-000021B74250")]
+  public interface __Skinner {
+    /// <summary>
+    /// Raised when the help button on the skinned window is clicked.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void HelpButtonClick();
+    
+    /// <summary>
+    /// Raised when the custom button on the skinned window is clicked.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(2)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void CustomButtonClick();
+    
+    /// <summary>
+    /// Raised from the skin-selection dialog's help button, which is separate from HelpButtonClick.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(3)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void ChangeSkinDialogHelpClick();
+  }
+  
+  /// <summary>
+  /// Event delegates are hidden (FHidden) and not COM-visible. Each one takes no arguments,
+  /// matching its __Skinner source method.
+  /// </summary>
+  [System.Runtime.InteropServices.ComVisible(false)]
+  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
+  public delegate void __Skinner_ChangeSkinDialogHelpClickEventHandler();
+  
+  [System.Runtime.InteropServices.ComVisible(false)]
+  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
+  public delegate void __Skinner_CustomButtonClickEventHandler();
+  
+  [System.Runtime.InteropServices.ComVisible(false)]
+  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
+  public delegate void __Skinner_HelpButtonClickEventHandler();
+}

@@ -1,0 +1,596 @@
+Option Strict Off
+Option Explicit On
+Imports System.IO
+Imports System.drawing
+Imports Microsoft.VisualBasic.Compatibility.VB6
+Partial Friend Class Form1
+	Inherits System.Windows.Forms.Form
+    Public WithEvents txtSPVpath As System.Windows.Forms.TextBox
+    Public WithEvents txtPCDir As System.Windows.Forms.TextBox
+    '''''''''''''''''''''''''''''''''''''
+    '
+    '   SYNCHRONIZE BUTTON CODE
+    '
+    '''''''''''''''''''''''''''''''''''''
+	Public Sub Sync_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Sync.Click
+        ' DoEvents runs throughout this handler, so a second click could start a new run inside
+        ' the current one. The button stays disabled until the end of the Try or the Catch.
+        Sync.Enabled = False
+
+        Dim Stamp As Object
+        Dim Stamp2 As Object
+        Dim sPcDir1 As String, sSpVDir1 As String, sPcDir As String, sSpVDir As String
+        Dim sStmp1 As String, MyDir As String, sPcDir2 As String, sSpVDir2 As String
+        Dim sStmp2 As String, sPcDir3 As String, sSpVDir3 As String, sPCDir4 As String, sspDir4 As String
+        Dim sStamp4 As String, sPcDir5 As String, sSpVDir5 As String, Sstamp5 As String
+        Dim iFilePC As Short
+        Dim iFileSP As Short
+
+        Dim iCount As Short
+        Dim iCount2 As Short
+        Dim I As Short
+        Dim Ctr As Short
+        Dim Btn As Short, Btn2 As Short
+        ' These are never assigned, so each is Nothing. They only give Stamp and Stamp2 a starting
+        ' value before the pair files are read.
+        Dim PCDir1, SPVDir1, PCDir2, SPVDir2, PCDir3 As Object
+        Dim SPVDir3, PCDir4, SPVDir4, PCDir5, SPVDir5 As Object
+        Try
+            sPcDir = txtPCDir.Text
+            sSpVDir = txtSPVpath.Text
+            ' DoEvents lets the list, labels and progress bar repaint between the blocking control
+            ' calls.
+            System.Windows.Forms.Application.DoEvents()
+
+            ' This avoids a doubled backslash at the device root. "\" becomes "\*.*", and "\My
+            ' Documents" becomes "\My Documents\*.*".
+            If sSpVDir = "\" Then
+                MyDir = sSpVDir & "*.*"
+            Else
+                MyDir = sSpVDir & "\*.*"
+            End If
+            System.Windows.Forms.Application.DoEvents()
+            ' The labels are blanked so that results from a previous run or pair do not stay on
+            ' screen. Label2 reports the pull and Label3 reports the push.
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+            ' Each pair pulls device-to-PC first, then pushes PC-to-device, with the same "/d"
+            ' option both ways. Every False return is reported with the no-files message.
+            If SregoCETPx1.PullFileEx(MyDir, sPcDir, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+            ' The main pair's PC folder always gets "\*.*" appended, whatever the folder text ends
+            ' with.
+            If SregoCETPx1.PushFileEx(sPcDir & "\*.*", sSpVDir, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+            Me.List1.Items.Add("")
+            ' List1 is never cleared in this handler. Each saved pair's log write therefore
+            ' appends every earlier line again, including the main pair's lines.
+            If chkLogSync.CheckState = CheckState.Checked Then
+                ' FreeFile returns an unused file number, so the log channel never collides with
+                ' channel 1, which is used for the pair files.
+                iFilePC = FreeFile()
+                ' Append mode creates sync.log if it does not exist, and otherwise adds to its
+                ' end.
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    ' WriteLine wraps each string in double quotes. A blank separator item is
+                    ' written as a line holding "" (two quote characters).
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+            ProgressBar.Value = 0
+            Picture1.Visible = False
+            ProgressBar.Value = 0
+            System.Windows.Forms.Application.DoEvents()
+            Stamp = PCDir1
+
+            ' Closes channel 1 first so that FileOpen on the same number does not find it still
+            ' open from an earlier pass.
+            FileClose(1)
+
+            FileOpen(1, GetPath() & "\PCDir1.txt", OpenMode.Input)
+
+            ' Only the last line of the file is kept. If the file is empty, Stamp keeps the value
+            ' of PCDir1, which is Nothing.
+            Do While Not EOF(1)
+                Stamp = LineInput(1)
+            Loop
+
+            ' Removes every double-quote character, so the stored text can be compared and passed
+            ' as a path.
+            sStmp1 = Replace(Stamp, Chr(34), "")
+
+            FileClose(1)
+
+
+            Stamp2 = SPVDir1
+
+            FileClose(1)
+
+            FileOpen(1, GetPath() & "\spdir1.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp2 = LineInput(1)
+            Loop
+
+            sStmp2 = Replace(Stamp2, Chr(34), "")
+
+            FileClose(1)
+
+
+            ' An unconfigured pair still holds the Browse prompt text. The comparison is exact and
+            ' case-sensitive, so any other text is treated as a path. The GoTo skips straight to
+            ' the next pair.
+            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+                GoTo NO1
+            End If
+
+            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+                GoTo NO1
+            End If
+
+
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+            ' Unlike the main pair, the device side is passed as stored, with no "\*.*" added. The
+            ' PC side gets "\*.*" only for the push below.
+            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+
+            If chkLogSync.CheckState = CheckState.Checked Then
+                iFilePC = FreeFile()
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+            Me.ProgressBar.Value = 0
+
+            Me.Picture1.Visible = False
+            Me.ProgressBar.Value = 0
+
+' Start of saved pair 2. It is reached both after pair 1 finishes and when pair 1 is skipped.
+NO1:
+            System.Windows.Forms.Application.DoEvents()
+            Stamp = PCDir2
+            FileClose(1)
+            FileOpen(1, GetPath() & "\PCDir2.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp = LineInput(1)
+            Loop
+
+            sStmp1 = Replace(Stamp, Chr(34), "")
+
+            FileClose(1)
+
+
+            Stamp2 = SPVDir2
+            FileClose(1)
+            FileOpen(1, GetPath() & "\spdir2.txt", OpenMode.Input)
+
+            Do While Not EOF(1)
+                Stamp2 = LineInput(1)
+            Loop
+
+            sStmp2 = Replace(Stamp2, Chr(34), "")
+
+            FileClose(1)
+
+
+            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+                GoTo NO2
+            End If
+
+            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+                GoTo NO2
+            End If
+
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+            Me.List1.Items.Add("")
+            If chkLogSync.CheckState = CheckState.Checked Then
+                iFilePC = FreeFile()
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+            Me.ProgressBar.Value = 0
+            Me.Picture1.Visible = False
+            Me.ProgressBar.Value = 0
+
+' Start of saved pair 3, reached the same way from pair 2.
+NO2:
+            System.Windows.Forms.Application.DoEvents()
+            Stamp = PCDir3
+            FileClose(1)
+            FileOpen(1, GetPath() & "\PCDir3.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp = LineInput(1)
+            Loop
+
+            sStmp1 = Replace(Stamp, Chr(34), "")
+
+            FileClose(1)
+
+
+            Stamp2 = SPVDir3
+            FileClose(1)
+
+            FileOpen(1, GetPath() & "\spdir3.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp2 = LineInput(1)
+            Loop
+
+            sStmp2 = Replace(Stamp2, Chr(34), "")
+
+            FileClose(1)
+
+
+            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+                GoTo NO3
+            End If
+
+            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+                GoTo NO3
+            End If
+
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+            Me.List1.Items.Add("")
+            If chkLogSync.CheckState = CheckState.Checked Then
+                iFilePC = FreeFile()
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+
+            Me.ProgressBar.Value = 0
+
+            Me.Picture1.Visible = False
+            Me.ProgressBar.Value = 0
+
+' Start of saved pair 4, reached the same way from pair 3.
+NO3:
+            System.Windows.Forms.Application.DoEvents()
+            Stamp = PCDir4
+            FileClose(1)
+            FileOpen(1, GetPath() & "\PCDir4.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp = LineInput(1)
+            Loop
+
+            sStmp1 = Replace(Stamp, Chr(34), "")
+
+            FileClose(1)
+
+
+            Stamp2 = SPVDir4
+            FileClose(1)
+
+            FileOpen(1, GetPath() & "\spdir4.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp2 = LineInput(1)
+            Loop
+
+            sStmp2 = Replace(Stamp2, Chr(34), "")
+
+            FileClose(1)
+
+
+            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+                GoTo NO4
+            End If
+
+            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+                GoTo NO4
+            End If
+
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+            Me.List1.Items.Add("")
+            If chkLogSync.CheckState = CheckState.Checked Then
+                iFilePC = FreeFile()
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+            Me.ProgressBar.Value = 0
+            Me.Picture1.Visible = False
+            Me.ProgressBar.Value = 0
+' Start of saved pair 5, reached the same way from pair 4.
+NO4:
+            System.Windows.Forms.Application.DoEvents()
+            Stamp = PCDir5
+            FileClose(1)
+            FileOpen(1, GetPath() & "\PCDir5.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp = LineInput(1)
+            Loop
+
+            sStmp1 = Replace(Stamp, Chr(34), "")
+
+            FileClose(1)
+
+
+            Stamp2 = SPVDir5
+            FileClose(1)
+
+            FileOpen(1, GetPath() & "\spdir5.txt", OpenMode.Input)
+            Do While Not EOF(1)
+                Stamp2 = LineInput(1)
+            Loop
+
+            sStmp2 = Replace(Stamp2, Chr(34), "")
+
+            FileClose(1)
+            System.Windows.Forms.Application.DoEvents()
+
+            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+                GoTo NO5
+            End If
+
+            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+                GoTo NO5
+            End If
+
+            Me.ProgressBar.Visible = True
+            Me.Picture1.Visible = True
+            Me.Label2.Text = " "
+            Me.Label3.Text = " "
+            System.Windows.Forms.Application.DoEvents()
+
+            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync From Device Completed Successfully.")
+
+                Me.Label2.Text = "File Sync From Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No files To Copy From The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            System.Windows.Forms.Application.DoEvents()
+
+            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("File Sync To Device Completed Successfully.")
+
+                Me.Label3.Text = "File Sync To Device Completed Successfully."
+
+            Else
+                System.Windows.Forms.Application.DoEvents()
+
+                Me.List1.Items.Add("No Files To Copy To The Device")
+
+            End If
+
+            Me.List1.Items.Add("")
+            If chkLogSync.CheckState = CheckState.Checked Then
+                iFilePC = FreeFile()
+                FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
+                For Btn = 0 To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, Btn))
+                Next Btn
+                FileClose(iFilePC)
+            End If
+
+            Me.ProgressBar.Value = 0
+            Me.Picture1.Visible = False
+            Me.ProgressBar.Value = 0
+' Pair 5 is skipped to here when its text holds the Browse prompt.
+NO5:
+        Catch ex As Exception
+
+            ' Any exception ends the whole run here, with no message shown. That includes a
+            ' missing PCDirN.txt or spdirN.txt, which FileOpen in Input mode cannot open. Pairs
+            ' after the failing one are not synced.
+            Me.Sync.Enabled = True
+            Exit Sub
+        End Try
+        ' Normal exit. This is reached only when no exception occurred.
+        Me.Sync.Enabled = True
+
+    End Sub
+    Private Sub SregoCETPx1_PullInfo(ByVal eventSender As System.Object, ByVal filecount As Long, ByVal eventArgs As AxSREGOCETPXLib._DSregoCETPxEvents_PullInfoEvent)
+
+
+        List1.Items.Add("Synchronize Files From The Device " & DateString & " " & TimeString)
+        List1.Items.Add("")
+        Me.ProgressBar.Value = -1
+
+        Me.ProgressBar.Minimum = 0
+        Me.ProgressBar.Maximum = 1
+    End Sub
+    '''''''''''''''''''''''''''''''''
+    '
+    '   SREGOCETP CODE
+    '
+    '''''''''''''''''''''''''''''''''
+    Private Sub SregoCETPx1_PreFilePull(ByVal eventSender As System.Object, ByVal eventArgs As AxSREGOCETPXLib._DSregoCETPxEvents_PreFilePullEvent) Handles SregoCETPx1.PreFilePull
+
+        ' This runs once per file, before that file is pulled. It adds three lines to List1, and
+        ' those lines also go into sync.log when logging is on.
+        List1.Items.Add("Source: " & eventArgs.sourceFile)
+        List1.Items.Add("Destination: " & eventArgs.destFile)
+        ' Str puts a leading space before a non-negative number. A size of 1024 therefore shows as
+        ' "Size:  1024 bytes", with two spaces.
+        List1.Items.Add("Size: " & Str(eventArgs.size) & " bytes")
+        ' Lets the list repaint while a multi-file pull is still running.
+        System.Windows.Forms.Application.DoEvents()
+
+    End Sub
+End Class
