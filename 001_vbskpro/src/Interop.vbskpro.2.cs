@@ -389,6 +389,121 @@ namespace vbskpro
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_SaveSkinsFolder([In] [Out] ref bool p0);
         
+        [DispIdAttribute(1745027136)]
+        public virtual extern vbskpro.skShowElementsConstants MinButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027135)]
+        public virtual extern vbskpro.skShowElementsConstants MaxButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027134)]
+        public virtual extern vbskpro.skShowElementsConstants CloseButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027133)]
+        public virtual extern bool ChangeSkinButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027132)]
+        public virtual extern bool CustomButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027131)]
+        public virtual extern bool HelpButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027130)]
+        public virtual extern bool MinToBarButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027129)]
+        public virtual extern bool AlwaysOnTopButton { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027128)]
+        public virtual extern vbskpro.skSkinConstants SkinToDraw { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; }
+        
+        [DispIdAttribute(1745027127)]
+        public virtual extern stdole.StdPicture SkinPicture { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027125)]
+        public virtual extern bool SaveToRegistry { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027124)]
+        public virtual extern stdole.StdFont TitleBarFont { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Interface)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027123)]
+        public virtual extern string CloseButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027122)]
+        public virtual extern string MinButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027121)]
+        public virtual extern string MaxButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027120)]
+        public virtual extern string RestoreButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027119)]
+        public virtual extern string MinToBarButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027118)]
+        public virtual extern string RestoreFromBarButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027117)]
+        public virtual extern string AlwaysOnTopButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027116)]
+        public virtual extern string AlwaysOnTopDownButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027115)]
+        public virtual extern string ChangeSkinButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027114)]
+        public virtual extern string CustomButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027113)]
+        public virtual extern string HelpButtonToolTipText { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027111)]
+        public virtual extern vbskpro.skShowElementsConstants ShowFormIcon { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027106)]
+        public virtual extern bool ChangeControlsBackColor { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027105)]
+        public virtual extern bool ChangeControlsForeColor { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027084)]
+        public virtual extern vbskpro.skApplyToConstants ApplyTo { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027081)]
+        public virtual extern object FormHeight { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.Struct)] get; }
+        
+        [DispIdAttribute(1745027080)]
+        public virtual extern bool ChangeSkinDialogVisible { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; }
+        
+        [DispIdAttribute(1745027078)]
+        public virtual extern bool Enabled { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027076)]
+        public virtual extern string SysDisableSkinCaption { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027075)]
+        public virtual extern string SysEnableSkinCaption { [MethodImplAttribute(MethodImplOptions.InternalCall)] [return: MarshalAs(UnmanagedType.BStr)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        [DispIdAttribute(1745027073)]
+        public virtual extern bool ShowInactiveState { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; [MethodImplAttribute(MethodImplOptions.InternalCall)] set; }
+        
+        public virtual extern bool ChangingAlignedControls { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; }
+        
+        public virtual extern vbskpro.skSysCommandsConstants ShowSysCommands { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; }
+        
+        public virtual extern bool MinimizedToBar { [MethodImplAttribute(MethodImplOptions.InternalCall)] get; }
+        
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        public virtual extern void MostrarMenuSistema(int x, int y);
+        
+        [MethodImplAttribute(MethodImplOptions.InternalCall)]
+        public virtual extern void PonerProp2AFormsQueYaEstaban();
+        
+        public virtual extern event __Skinner_HelpButtonClickEventHandler HelpButtonClick;
+        public virtual extern event __Skinner_CustomButtonClickEventHandler CustomButtonClick;
+        public virtual extern event __Skinner_ChangeSkinDialogHelpClickEventHandler ChangeSkinDialogHelpClick;
+        
         /// <summary>
         /// This member has no DispId, so it is bound only through the vtable of _ISubclass. Handles
         /// and message parameters are declared as 32-bit ints to match the interface definition.

@@ -11,7 +11,7 @@ namespace vbskpro
     public sealed class __Skinner_SinkHelper : __Skinner
     {
         // Methods that adapt interface methods to delegates
-        public void ChangeSkinDialogHelpClick()
+        public void ChangeSkinDialogHelpClick(ref string formName)
         {
             if (m_ChangeSkinDialogHelpClickDelegate != null)
             {
@@ -19,7 +19,7 @@ namespace vbskpro
                 return;
             }
         }
-        public void CustomButtonClick()
+        public void CustomButtonClick(ref string formName)
         {
             if (m_CustomButtonClickDelegate != null)
             {
@@ -27,13 +27,36 @@ namespace vbskpro
                 return;
             }
         }
-        public void HelpButtonClick()
+        public void HelpButtonClick(ref string formName)
         {
             if (m_HelpButtonClickDelegate != null)
             {
                 m_HelpButtonClickDelegate();
                 return;
             }
+        }
+
+        // The control's other events reach the sink too; no delegate of this helper stands for them.
+        public void MinToBarStateChange(ref string formName, ref bool minimizedToBarState)
+        {
+        }
+        public void AlwaysOnTopStateChange(ref string formName, ref bool alwaysOnTopState)
+        {
+        }
+        public void BeforeShowChangeSkinDialog(ref string formName)
+        {
+        }
+        public void AfterShowChangeSkinDialog(ref string formName, ref bool skinWasChanged, ref Skinner nSkinner)
+        {
+        }
+        public void AnyFormLoad(ref string formName, ref object formObject, ref Skinner nSkinner)
+        {
+        }
+        public void AnyFormUnLoad(ref string formName, ref object formObject, ref Skinner nSkinner)
+        {
+        }
+        public void EnableChange(ref bool skinIsEnabled)
+        {
         }
 
         internal __Skinner_SinkHelper()
@@ -222,6 +245,22 @@ namespace vbskpro
                 }
             }
         }
+        // __Skinner_Event's events, added and removed through the methods above
+        event __Skinner_ChangeSkinDialogHelpClickEventHandler __Skinner_Event.ChangeSkinDialogHelpClick
+        {
+            add { add_ChangeSkinDialogHelpClick(value); }
+            remove { remove_ChangeSkinDialogHelpClick(value); }
+        }
+        event __Skinner_CustomButtonClickEventHandler __Skinner_Event.CustomButtonClick
+        {
+            add { add_CustomButtonClick(value); }
+            remove { remove_CustomButtonClick(value); }
+        }
+        event __Skinner_HelpButtonClickEventHandler __Skinner_Event.HelpButtonClick
+        {
+            add { add_HelpButtonClick(value); }
+            remove { remove_HelpButtonClick(value); }
+        }
         /// <summary>
         /// The object passed in must be castable to UCOMIConnectionPointContainer, or the cast
         /// throws here; nothing is looked up until the first add.
@@ -335,6 +374,11 @@ namespace vbskpro
                 }
             }
         }
+        event __CTimer_ThatTimeEventHandler __CTimer_Event.ThatTime
+        {
+            add { add_ThatTime(value); }
+            remove { remove_ThatTime(value); }
+        }
         public __CTimer_EventProvider(object RCW)
         {
             m_ConnectionPointContainer = (UCOMIConnectionPointContainer)RCW;
@@ -379,6 +423,7 @@ namespace vbskpro
         /// </summary>
         [DispId(1610809347), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short)0x40)]
         public virtual extern void PulseTimer();
+        public virtual extern event __CTimer_ThatTimeEventHandler ThatTime;
     }
 
     /// <summary>

@@ -63,4 +63,16 @@ namespace vbskpro
 		skGreen = 2,
 		skSquareBlue = 3,
     }
+	/// <summary>
+	///Constants for the forms the skin applies to (AxSkinner.ApplyTo). No file names a member.
+	/// </summary>
+	public enum skApplyToConstants
+    {
+    }
+	/// <summary>
+	///Constants for the system commands shown (AxSkinner.get_ShowSysCommands). No file names a member.
+	/// </summary>
+	public enum skSysCommandsConstants
+    {
+    }
 }

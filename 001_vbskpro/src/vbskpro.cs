@@ -392,6 +392,121 @@ namespace vbskpro {
     [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_SaveSkinsFolder([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
+    
+    /// <summary>
+    /// The members that AxSkinner forwards beyond those above, appended after them so the earlier
+    /// vtable slots stay where they are. The read-only ones have a getter alone.
+    /// </summary>
+    [System.Runtime.InteropServices.DispIdAttribute(1745027136)]
+    vbskpro.skShowElementsConstants MinButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027135)]
+    vbskpro.skShowElementsConstants MaxButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027134)]
+    vbskpro.skShowElementsConstants CloseButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027133)]
+    bool ChangeSkinButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027132)]
+    bool CustomButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027131)]
+    bool HelpButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027130)]
+    bool MinToBarButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027129)]
+    bool AlwaysOnTopButton { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027128)]
+    vbskpro.skSkinConstants SkinToDraw { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027127)]
+    stdole.StdPicture SkinPicture { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027125)]
+    bool SaveToRegistry { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027124)]
+    stdole.StdFont TitleBarFont { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027123)]
+    string CloseButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027122)]
+    string MinButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027121)]
+    string MaxButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027120)]
+    string RestoreButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027119)]
+    string MinToBarButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027118)]
+    string RestoreFromBarButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027117)]
+    string AlwaysOnTopButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027116)]
+    string AlwaysOnTopDownButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027115)]
+    string ChangeSkinButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027114)]
+    string CustomButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027113)]
+    string HelpButtonToolTipText { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027111)]
+    vbskpro.skShowElementsConstants ShowFormIcon { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027106)]
+    bool ChangeControlsBackColor { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027105)]
+    bool ChangeControlsForeColor { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
+    vbskpro.skApplyToConstants ApplyTo { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027081)]
+    object FormHeight { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Struct)] get; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
+    bool ChangeSkinDialogVisible { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027078)]
+    bool Enabled { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027076)]
+    string SysDisableSkinCaption { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
+    string SysEnableSkinCaption { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    [System.Runtime.InteropServices.DispIdAttribute(1745027073)]
+    bool ShowInactiveState { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] set; }
+    
+    bool ChangingAlignedControls { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+    
+    vbskpro.skSysCommandsConstants ShowSysCommands { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+    
+    bool MinimizedToBar { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] get; }
+    
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void MostrarMenuSistema(int x, int y);
+    
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void PonerProp2AFormsQueYaEstaban();
   }
   
   /// <summary>
@@ -416,12 +531,12 @@ namespace vbskpro {
   /// Delegate for the ThatTime event. It takes no arguments, matching the source method.
   /// </summary>
   [System.Runtime.InteropServices.ComVisible(false)]
-  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
   public delegate void __CTimer_ThatTimeEventHandler();
   
   /// <summary>
-  /// Dispatch-only source interface for the skinner's events. Sinks are matched by DispId 1 to 3,
-  /// so these ids must not change.
+  /// Dispatch-only source interface for the skinner's ten events. Sinks are matched by DispId 1 to
+  /// 10, so these ids must not change. Every argument is passed by ref, and a sink may write back
+  /// through it.
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
   [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4240)]
@@ -433,36 +548,108 @@ namespace vbskpro {
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-    void HelpButtonClick();
+    void HelpButtonClick([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName);
     
     /// <summary>
     /// Raised when the custom button on the skinned window is clicked.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(2)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-    void CustomButtonClick();
+    void CustomButtonClick([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName);
     
     /// <summary>
     /// Raised from the skin-selection dialog's help button, which is separate from HelpButtonClick.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(3)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-    void ChangeSkinDialogHelpClick();
+    void ChangeSkinDialogHelpClick([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(4)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void MinToBarStateChange([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool minimizedToBarState);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(5)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AlwaysOnTopStateChange([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool alwaysOnTopState);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(6)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void BeforeShowChangeSkinDialog([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(7)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AfterShowChangeSkinDialog([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool skinWasChanged, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref vbskpro.Skinner nSkinner);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(8)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AnyFormLoad([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)] ref object formObject, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref vbskpro.Skinner nSkinner);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(9)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void AnyFormUnLoad([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string formName, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.IDispatch)] ref object formObject, [System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref vbskpro.Skinner nSkinner);
+    
+    [System.Runtime.InteropServices.DispIdAttribute(10)]
+    [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.PreserveSig | System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
+    void EnableChange([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool skinIsEnabled);
   }
   
   /// <summary>
-  /// Event delegates are hidden (FHidden) and not COM-visible. Each one takes no arguments,
-  /// matching its __Skinner source method.
+  /// Event delegates are not COM-visible. Each one takes no arguments: the sink helper raises it
+  /// for its __Skinner source method and leaves the method's arguments aside.
   /// </summary>
   [System.Runtime.InteropServices.ComVisible(false)]
-  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
   public delegate void __Skinner_ChangeSkinDialogHelpClickEventHandler();
   
   [System.Runtime.InteropServices.ComVisible(false)]
-  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
   public delegate void __Skinner_CustomButtonClickEventHandler();
   
   [System.Runtime.InteropServices.ComVisible(false)]
-  [System.Runtime.InteropServices.TypeLibType((System.Int16)16)]
   public delegate void __Skinner_HelpButtonClickEventHandler();
+  
+  /// <summary>
+  /// Coclass interfaces: each stands for its class's default interface and, where the class has
+  /// one, its event interface, so that "new Skinner()" and the like create the coclass.
+  /// </summary>
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEBD-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.CoClass(typeof(vbskpro.SkinnerClass))]
+  public interface Skinner : vbskpro._Skinner, vbskpro.__Skinner_Event {
+  }
+  
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCECA-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.CoClass(typeof(vbskpro.CTimerClass))]
+  public interface CTimer : vbskpro._CTimer, vbskpro.__CTimer_Event {
+  }
+  
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEC9-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.CoClass(typeof(vbskpro.GSubclassClass))]
+  public interface GSubclass : vbskpro._GSubclass {
+  }
+  
+  [System.Runtime.InteropServices.ComImport]
+  [System.Runtime.InteropServices.GuidAttribute("014DCEBA-B522-11D6-82C2-000021B74250")]
+  [System.Runtime.InteropServices.CoClass(typeof(vbskpro.ISubclassClass))]
+  public interface ISubclass : vbskpro._ISubclass {
+  }
+  
+  /// <summary>
+  /// Managed event interfaces over the source interfaces. Adding or removing a handler goes
+  /// through the provider named here, which advises a sink helper on the control's connection
+  /// point.
+  /// </summary>
+  [System.Runtime.InteropServices.ComEventInterface(typeof(vbskpro.__Skinner), typeof(vbskpro.__Skinner_EventProvider))]
+  [System.Runtime.InteropServices.ComVisible(false)]
+  public interface __Skinner_Event {
+    event vbskpro.__Skinner_HelpButtonClickEventHandler HelpButtonClick;
+    event vbskpro.__Skinner_CustomButtonClickEventHandler CustomButtonClick;
+    event vbskpro.__Skinner_ChangeSkinDialogHelpClickEventHandler ChangeSkinDialogHelpClick;
+  }
+  
+  [System.Runtime.InteropServices.ComEventInterface(typeof(vbskpro.__CTimer), typeof(vbskpro.__CTimer_EventProvider))]
+  [System.Runtime.InteropServices.ComVisible(false)]
+  public interface __CTimer_Event {
+    event vbskpro.__CTimer_ThatTimeEventHandler ThatTime;
+  }
 }

@@ -886,7 +886,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_SaveSkinsFolder", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_SaveSkinsFolder;
+            return this.ocx.get_ChSD_SaveSkinsFolder();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -895,7 +895,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_SkinsFolder", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_SkinsFolder;
+            return this.ocx.get_ChSD_SkinsFolder();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -904,7 +904,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_CancelCommandButtonCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_CancelCommandButtonCaption;
+            return this.ocx.get_ChSD_CancelCommandButtonCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -913,7 +913,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_OkCommandButtonCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_OkCommandButtonCaption;
+            return this.ocx.get_ChSD_OkCommandButtonCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -922,7 +922,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_UseSkinFileCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_UseSkinFileCaption;
+            return this.ocx.get_ChSD_UseSkinFileCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -931,7 +931,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_LoadFromFileCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_LoadFromFileCaption;
+            return this.ocx.get_ChSD_LoadFromFileCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -940,7 +940,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_SaveToFileCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_SaveToFileCaption;
+            return this.ocx.get_ChSD_SaveToFileCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -949,7 +949,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_ChangeForeColorCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_ChangeForeColorCaption;
+            return this.ocx.get_ChSD_ChangeForeColorCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -958,7 +958,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_BodyForeColorSetCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_BodyForeColorSetCaption;
+            return this.ocx.get_ChSD_BodyForeColorSetCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -967,7 +967,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_BodySkinComboBoxCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_BodySkinComboBoxCaption;
+            return this.ocx.get_ChSD_BodySkinComboBoxCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -976,7 +976,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_TitleBarForeColorSetCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_TitleBarForeColorSetCaption;
+            return this.ocx.get_ChSD_TitleBarForeColorSetCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -985,7 +985,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_TitleBarSkinComboBoxCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_TitleBarSkinComboBoxCaption;
+            return this.ocx.get_ChSD_TitleBarSkinComboBoxCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -994,7 +994,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_ManualSetFrameCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_ManualSetFrameCaption;
+            return this.ocx.get_ChSD_ManualSetFrameCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1003,7 +1003,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_FormCaption", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_FormCaption;
+            return this.ocx.get_ChSD_FormCaption();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1012,7 +1012,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_HelpButtonBehavior", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_HelpButtonBehavior;
+            return this.ocx.get_ChSD_HelpButtonBehavior();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1021,7 +1021,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_ShowHelpButton", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_ShowHelpButton;
+            return this.ocx.get_ChSD_ShowHelpButton();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1030,7 +1030,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_ChSD_UserAvailableOptions", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.ChSD_UserAvailableOptions;
+            return this.ocx.get_ChSD_UserAvailableOptions();
         }
         /// <summary>
         /// Invokes ExtractSkinPicture on the ActiveX control.
@@ -1069,7 +1069,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_Licencia", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.Licencia;
+            return this.ocx.get_Licencia();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1080,7 +1080,7 @@ namespace Axvbskpro {
             }
             // Read only access to the form icon, converted from the control's OLE picture to a
             // managed Image.
-            return AxHost.GetPictureFromIPicture(((object)(this.ocx.FormIcon)));
+            return AxHost.GetPictureFromIPicture(((object)(this.ocx.get_FormIcon())));
         }
         /// <summary>
         /// Invokes About on the ActiveX control.
@@ -1098,7 +1098,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_Skin", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.Skin;
+            return this.ocx.get_Skin();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1109,7 +1109,7 @@ namespace Axvbskpro {
             }
             // The control stores colours as OLE colours; AxHost converts them to
             // System.Drawing.Color.
-            return AxHost.GetColorFromOleColor(this.ocx.BodyForeColor);
+            return AxHost.GetColorFromOleColor(this.ocx.get_BodyForeColor());
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1119,7 +1119,7 @@ namespace Axvbskpro {
                 throw new AxHost.InvalidActiveXStateException("get_TitleBarForeColor", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
             // Same OLE to managed colour conversion as for the body colour.
-            return AxHost.GetColorFromOleColor(this.ocx.TitleBarForeColor);
+            return AxHost.GetColorFromOleColor(this.ocx.get_TitleBarForeColor());
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1128,7 +1128,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_BodySkin", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.BodySkin;
+            return this.ocx.get_BodySkin();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1137,7 +1137,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_TitleBarSkin", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.TitleBarSkin;
+            return this.ocx.get_TitleBarSkin();
         }
         /// <summary>
         /// Devuelve el valor de la propiedad
@@ -1146,7 +1146,7 @@ namespace Axvbskpro {
             if ((this.ocx == null)) {
                 throw new AxHost.InvalidActiveXStateException("get_AlwaysOnTop", AxHost.ActiveXInvokeKind.MethodInvoke);
             }
-            return this.ocx.AlwaysOnTop;
+            return this.ocx.get_AlwaysOnTop();
         }
         /// <summary>
         /// Builds the event sink and connects it to the control's event interface; the cookie is
