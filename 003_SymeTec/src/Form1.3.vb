@@ -125,7 +125,7 @@ Partial Friend Class Form1
 
 	End Sub
 
-	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim KeyVal2, KeyVal As Integer
 		Dim P, Path, green As Object
 		Dim PCdir, SPdir, PCDirTime, SPDirTime As Object
@@ -509,7 +509,7 @@ Partial Friend Class Form1
 	End Sub
 
 
-	Private Sub Form1_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Form1_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Resize
 		WebBrowser1.Height = Me.Height
 
 		' Minimizing hides the form, leaving only the tray icon.

@@ -18,6 +18,17 @@ Partial Friend Class Form1
 	''' Predefined handle for the HKEY_LOCAL_MACHINE registry root.
 	''' </summary>
 	Private Const LOCALMACHINE As Integer = &H80000002
+	Private Const WM_CLOSE As Integer = &H10
+	Private Const BIF_RETURNONLYFSDIRS As Integer = &H1
+	Private Declare Function FindWindow Lib "user32" Alias "FindWindowA" (ByVal lpClassName As String, ByVal lpWindowName As String) As Integer
+	Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+	Private Declare Function RegOpenKey Lib "advapi32.dll" Alias "RegOpenKeyA" (ByVal hKey As Integer, ByVal lpSubKey As String, ByRef phkResult As Integer) As Integer
+	Private Declare Function RegQueryValueEx Lib "advapi32.dll" Alias "RegQueryValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByVal lpData As String, ByRef lpcbData As Integer) As Integer
+	Private Declare Function RegSetValueEx Lib "advapi32.dll" Alias "RegSetValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal Reserved As Integer, ByVal dwType As Integer, ByVal lpData As String, ByVal cbData As Integer) As Integer
+	Private Declare Function RegDeleteValue Lib "advapi32.dll" Alias "RegDeleteValueA" (ByVal hKey As Integer, ByVal lpValueName As String) As Integer
+	Private Declare Function SHBrowseForFolder Lib "shell32.dll" Alias "SHBrowseForFolderA" (ByRef lpBrowseInfo As BrowseInfo) As Integer
+	Private Declare Function SHGetPathFromIDList Lib "shell32.dll" Alias "SHGetPathFromIDListA" (ByVal pidl As Integer, ByVal pszPath As String) As Integer
+	Private Declare Sub CoTaskMemFree Lib "ole32.dll" (ByVal pv As Integer)
 	''' <summary>
 	''' Syncs folder pair 1: the device folder in txtSPVpath1 and the PC folder in txtpcdir1 on
 	''' frmDirectories. The pull from the device runs before the push to it. Each step's result goes
@@ -473,11 +484,11 @@ ProgressBar.Value = 0
     ''' <summary>
     ''' Closing or disposing the form ends the whole application, not just this window.
     ''' </summary>
-    Private Sub Form1_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         System.Windows.Forms.Application.Exit()
     End Sub
 
-    Private Sub Form1_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Form1_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
         System.Windows.Forms.Application.Exit()
     End Sub
 

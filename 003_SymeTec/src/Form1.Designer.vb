@@ -1,5 +1,38 @@
 Partial Class Form1
 	Inherits System.Windows.Forms.Form
+	'Form overrides dispose to clean up the component list.
+	Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
+	'Required by the Windows Form Designer
+	Private components As System.ComponentModel.IContainer
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+    Public WithEvents chkLoadFromCached As System.Windows.Forms.CheckBox
+    Public WithEvents SyncDir5 As System.Windows.Forms.Button
+    Public WithEvents SyncDir4 As System.Windows.Forms.Button
+    Public WithEvents SyncDir3 As System.Windows.Forms.Button
+    Public WithEvents SyncDir2 As System.Windows.Forms.Button
+    Public WithEvents SyncDir1 As System.Windows.Forms.Button
+    Public WithEvents Command3 As System.Windows.Forms.Button
+    Public WithEvents Text1 As System.Windows.Forms.TextBox
+    Public WithEvents chkSubDirs As System.Windows.Forms.CheckBox
+    Public WithEvents List4 As System.Windows.Forms.ListBox
+    Public WithEvents List3 As System.Windows.Forms.ListBox
+    Public WithEvents lstfiles As System.Windows.Forms.ListBox
+    Public WithEvents Command2 As System.Windows.Forms.Button
+    Public WithEvents Command1 As System.Windows.Forms.Button
+    Public WithEvents Text2 As System.Windows.Forms.TextBox
+    Public WithEvents txtInst10 As System.Windows.Forms.TextBox
+    Public WithEvents txtInst9 As System.Windows.Forms.TextBox
+    Public WithEvents txtInst8 As System.Windows.Forms.TextBox
+    Public WithEvents txtInst7 As System.Windows.Forms.TextBox
+    Public WithEvents Check1 As System.Windows.Forms.CheckBox
+    Public WithEvents MainMenu1 As System.Windows.Forms.MainMenu
 
     Public WithEvents txtChkBx As System.Windows.Forms.TextBox
     Public WithEvents txtInst6 As System.Windows.Forms.TextBox

@@ -4,9 +4,31 @@ Option Explicit On
 Imports VB = Microsoft.VisualBasic
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
-	Dim c(,) As String
+	' Column 0 stays empty: taga fills from column 1, and Form1_Resize reads from 1.
+	Dim c(6, 0) As String
+	Dim T As Boolean
+	Dim xx, yy As Integer
 	Public WithEvents chkLogSync As System.Windows.Forms.CheckBox
 
+	Public Sub New()
+		MyBase.New()
+		If m_vb6FormDefInstance Is Nothing Then
+			If m_InitializingDefInstance Then
+				m_vb6FormDefInstance = Me
+			Else
+				Try 
+					'For the start-up form, the form that Initialize runs is the default instance.
+					If System.Reflection.Assembly.GetExecutingAssembly.EntryPoint.DeclaringType Is GetType(Initialize) Then
+						m_vb6FormDefInstance = Me
+					End If
+				Catch
+				End Try
+			End If
+		End If
+		'This call is required by the Windows Form Designer.
+		InitializeComponent()
+	End Sub
+	
 	#Region "Upgrade Support "
 		Private Shared m_vb6FormDefInstance As Form1
 		Private Shared m_InitializingDefInstance As Boolean
@@ -121,8 +143,8 @@ Partial Friend Class Form1
             If f.Name = "" Then Exit For
             d = c.GetUpperBound(1)
             ' ReDim Preserve can only grow the last dimension, so each control gets a new column
-            ' of seven rows. c must already be dimensioned before the first call. For example, if
-            ' d is 3, the control is stored in column 4.
+            ' of seven rows. c is dimensioned with column 0 alone, so the first control goes into
+            ' column 1. For example, if d is 3, the control is stored in column 4.
             ReDim Preserve c(6, d + 1)
             c(0, d + 1) = f.Name
             c(1, d + 1) = CStr(f.Left)
