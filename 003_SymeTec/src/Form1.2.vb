@@ -565,7 +565,7 @@ NO5:
         Me.Sync.Enabled = True
 
     End Sub
-    Private Sub SregoCETPx1_PullInfo(ByVal eventSender As System.Object, ByVal filecount As Long, ByVal eventArgs As AxSREGOCETPXLib._DSregoCETPxEvents_PullInfoEvent)
+    Private Sub SregoCETPx1_PullInfo(ByVal eventSender As System.Object, ByVal eventArgs As AxSREGOCETPXLib._DSregoCETPxEvents_PullInfoEvent) Handles SregoCETPx1.PullInfo
 
 
         List1.Items.Add("Synchronize Files From The Device " & DateString & " " & TimeString)

@@ -34,7 +34,7 @@ Partial Friend Class Form1
 	''' frmDirectories. The pull from the device runs before the push to it. Each step's result goes
 	''' into List1, which is also what the log records.
 	''' </summary>
-	Private Sub SyncDir1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub SyncDir1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir1.Click
 
 
 		Dim DirectorySource As String
@@ -109,7 +109,7 @@ ProgressBar.Value = 0
 	''' <summary>
 	''' Same steps as SyncDir1_Click, for folder pair 2.
 	''' </summary>
-	Private Sub SyncDir2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub SyncDir2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir2.Click
 
 		Dim DirectorySource As String
 		Dim ret As String
@@ -170,7 +170,7 @@ ProgressBar.Value = 0
 	''' <summary>
 	''' Same steps as SyncDir1_Click, for folder pair 3.
 	''' </summary>
-	Private Sub SyncDir3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub SyncDir3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir3.Click
 
 
 		Dim DirectorySource As String
@@ -231,7 +231,7 @@ ProgressBar.Value = 0
 	''' <summary>
 	''' Same steps as SyncDir1_Click, for folder pair 4.
 	''' </summary>
-	Private Sub SyncDir4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub SyncDir4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir4.Click
 
 
 		Dim DirectorySource As String
@@ -296,7 +296,7 @@ ProgressBar.Value = 0
 	''' <summary>
 	''' Same steps as SyncDir1_Click, for folder pair 5.
 	''' </summary>
-	Private Sub SyncDir5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub SyncDir5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir5.Click
 
 
 		Dim DirectorySource As String

@@ -79,7 +79,7 @@ Partial Friend Class Form1
         MsgBox("Contoso Ledger Tool" & Chr(169) & " Version 1.0.1" & Chr(13) & "Copyright" & Chr(169) & " Contoso Ledger (CL) 2003")
 	End Sub
 	
-	Private Sub chkLogSync_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub chkLogSync_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkLogSync.CheckStateChanged
 		Dim sKey As String = "logfile"
 		
 		If chkLogSync.CheckState = System.Windows.Forms.CheckState.Checked Then
