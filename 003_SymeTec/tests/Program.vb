@@ -91,6 +91,36 @@ Friend Module Program
 		AddHandler Application.Idle, handler
 	End Sub
 
+	''' <summary>Starts SymeTec in a process of its own (mono SymeTec.exe args) on this display.</summary>
+	Function StartProgram(ByVal args As String) As Process
+		Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, "SymeTec.exe") & """ " & args)
+		info.UseShellExecute = False
+		Return Process.Start(info)
+	End Function
+
+	''' <summary>Waits until condition holds, for a minute at most.</summary>
+	Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+		Dim deadline As DateTime = DateTime.Now.AddMinutes(1)
+		While Not condition()
+			If DateTime.Now > deadline Then Return False
+			Thread.Sleep(200)
+		End While
+		Return True
+	End Function
+
+	''' <summary>Clicks a control (a check box, a list) as the mouse does: its OnClick runs.</summary>
+	Sub Click(ByVal target As Control)
+		Raise(target, "OnClick")
+	End Sub
+
+	Sub DoubleClick(ByVal target As Control)
+		Raise(target, "OnDoubleClick")
+	End Sub
+
+	Private Sub Raise(ByVal target As Control, ByVal method As String)
+		target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+	End Sub
+
 	''' <summary>The open form of a type (a dialog the program showed).</summary>
 	Function OpenForm(Of T As Form)() As T
 		Return Application.OpenForms.OfType(Of T)().Single()
