@@ -91,7 +91,7 @@ Partial Friend Class Form1
 		BrowseForFolder = InString
 	End Function
 
-	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 
 
 		Dim Result As String = BrowseForFolder(System.Windows.Forms.Form.ActiveForm)

@@ -378,9 +378,9 @@ ProgressBar.Value = 0
 
 	''' <summary>
 	''' Saves the PC folder on every text change. File number 1 is fixed here and is closed first in
-	''' case it is still open. PCDIR.txt and PCDir.txt name the same file on Windows.
+	''' case it is still open. It writes and reads the same PCDir.txt.
 	''' </summary>
-	Private Sub txtPCDir_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtPCDir_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtPCDir.TextChanged
 		Dim TextStr As String
 		Dim Line As Object
 		
@@ -389,7 +389,7 @@ ProgressBar.Value = 0
 		TextStr = txtPCDir.Text
 		
 		txtPCDir.Text = TextStr
-		FileOpen(1, VB6.GetPath & "\PCDIR.txt", OpenMode.Output)
+		FileOpen(1, VB6.GetPath & "\PCDir.txt", OpenMode.Output)
 		' WriteLine stores the text in quotes and Input below removes them, so the box is set back
 		' to the stored value.
 		WriteLine(1, TextStr)
@@ -404,7 +404,7 @@ ProgressBar.Value = 0
 	''' <summary>
 	''' Same save-and-read-back as txtPCDir_TextChanged, for the device folder in SPDir.txt.
 	''' </summary>
-	Private Sub txtSPVpath_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub txtSPVpath_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles txtSPVpath.TextChanged
 		Dim Line As Object
 		
 		FileClose(1)

@@ -90,13 +90,13 @@ Partial Friend Class Form1
 		End If
 	End Sub
 	
-    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
 		Dim MySec As New frmSphoneDir
 		MySec.Owner = Me
 		MySec.ShowDialog()
 	End Sub
 	
-	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
 		frmDirectories.DefInstance.Visible = True
 	End Sub
 	
