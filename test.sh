@@ -12,7 +12,7 @@ export DISPLAY=:$n
 Xvfb "$DISPLAY" -screen 0 1280x1024x24 >/dev/null 2>&1 &
 xvfb=$!
 sleep 1
-matchbox-window-manager >/dev/null 2>&1 &
+openbox >/dev/null 2>&1 &
 wm=$!
 home=$(mktemp -d)
 trap 'kill $wm $xvfb 2>/dev/null; rm -rf "$home"' EXIT

@@ -55,9 +55,10 @@ Friend Module Program
 
 	''' <summary>
 	''' Starts the program through Initialize.Main on a thread of its own, with no default forms
-	''' left from an earlier run, calls check with its main window once that is up, then exits it.
+	''' left from an earlier run, calls check with its main window once that is up, then exits it,
+	''' unless check itself makes the program end (endsItself), which it must do within a minute.
 	''' </summary>
-	Sub Run(ByVal check As Action(Of Form1))
+	Sub Run(ByVal check As Action(Of Form1), Optional ByVal endsItself As Boolean = False)
 		Dim failure As Exception = Nothing
 		Dim ran As Boolean = False
 		Dim ui As New Thread(Sub()
@@ -70,13 +71,13 @@ Friend Module Program
 											  Catch ex As Exception
 												  failure = ex
 											  End Try
-											  Application.Exit()
+											  If failure IsNot Nothing OrElse Not endsItself Then Application.Exit()
 										  End Sub)
 								 Initialize.Main()
 							 End Sub)
 		ui.SetApartmentState(ApartmentState.STA)
 		ui.Start()
-		If Not ui.Join(120000) Then Throw New TimeoutException("the program did not exit")
+		If Not ui.Join(60000) Then Throw New TimeoutException("the program did not exit")
 		If failure IsNot Nothing Then System.Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(failure).Throw()
 		Assert.True(ran, "the program's window never came up")
 	End Sub
@@ -91,10 +92,11 @@ Friend Module Program
 		AddHandler Application.Idle, handler
 	End Sub
 
-	''' <summary>Starts SymeTec in a process of its own (mono SymeTec.exe args) on this display.</summary>
+	''' <summary>Starts SymeTec from this folder in a process of its own, with the README's start command.</summary>
 	Function StartProgram(ByVal args As String) As Process
-		Dim info As New ProcessStartInfo("mono", """" & Path.Combine(Folder, "SymeTec.exe") & """ " & args)
+		Dim info As New ProcessStartInfo("bash", """" & Path.GetFullPath(Path.Combine(Folder, "../../../../../start.sh")) & """ " & args)
 		info.UseShellExecute = False
+		info.EnvironmentVariables("SYMETEC_DIR") = Folder
 		Return Process.Start(info)
 	End Function
 
