@@ -15,9 +15,9 @@ Namespace AxSREGOCETPXLib
     End Class
 
     Public Class _DSregoCETPxEvents_PushInfoEvent
-        Public filecount As Integer
+        Inherits _DSregoCETPxEvents_PullInfoEvent
         Public Sub New(ByVal filecount As Integer)
-            Me.filecount = filecount
+            MyBase.New(filecount)
         End Sub
     End Class
 
