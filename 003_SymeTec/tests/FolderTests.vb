@@ -38,6 +38,7 @@ Public Class FolderTests
 							 dlg.cmdUp.PerformClick()
 							 Assert.Equal("\", dlg.txtSphonePath.Text)
 							 Assert.False(dlg.cmdUp.Enabled)
+							 Assert.Equal("\", Saved("SPDir.txt"))
 							 dlg.Command1.PerformClick()
 						 End Sub)
 				f.Command2.PerformClick()

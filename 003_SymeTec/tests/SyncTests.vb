@@ -23,6 +23,8 @@ Public Class SyncTests
 				f.Sync.PerformClick()
 				Assert.True(f.Sync.Enabled)
 				Dim shown As String() = Lines(f)
+				Assert.Contains(shown, Function(l) l.StartsWith("Synchronize Files From The Device "))
+				Assert.Contains(shown, Function(l) l.StartsWith("Synchronize Files To The Device "))
 				Assert.Contains("Source: \Docs\fromdevice.txt", shown)
 				Assert.Contains("Size:  6 bytes", shown)
 				Assert.Contains("File Sync From Device Completed Successfully.", shown)
