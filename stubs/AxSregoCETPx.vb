@@ -214,12 +214,13 @@ Namespace AxSREGOCETPXLib
         End Function
 
         ' Copies one file and gives its status: 1 copied, 3 not newer than the file it would
-        ' replace (with "/d"), 0 failed. The copy keeps the source's time, as the device's copy does.
+        ' replace (with "/d"), 0 failed. The copy keeps the source's time, as the device's copy does,
+        ' to the microsecond (as Mono sets it), so "/d" compares the two times to the microsecond.
         Private Shared Function CopyOne(ByVal src As String, ByVal dest As String, ByVal options As String) As Integer
             Try
                 Dim srcTime As DateTime = File.GetLastWriteTimeUtc(src)
                 If options IsNot Nothing AndAlso options.ToLowerInvariant().Contains("/d") AndAlso File.Exists(dest) Then
-                    If srcTime <= File.GetLastWriteTimeUtc(dest) Then Return 3
+                    If srcTime.Ticks \ 10 <= File.GetLastWriteTimeUtc(dest).Ticks \ 10 Then Return 3
                 End If
                 File.Copy(src, dest, True)
                 File.SetLastWriteTimeUtc(dest, srcTime)

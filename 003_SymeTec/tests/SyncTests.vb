@@ -41,6 +41,23 @@ Public Class SyncTests
 	End Sub
 
 	<Fact>
+	Public Sub ASyncRightAfterAnotherOnFilesWrittenJustNowCopiesNothingAgain()
+		Dim pc As String = NewFolder()
+		Dim device As String = Setup("PCDir.txt", pc, "SPDir.txt", "\Docs")
+		Directory.CreateDirectory(Path.Combine(device, "Docs"))
+		File.WriteAllText(Path.Combine(device, "Docs/d.txt"), "device")
+		File.WriteAllText(Path.Combine(pc, "report.txt"), "pc")
+		Run(Sub(f As Form1)
+				f.Sync.PerformClick()
+				Dim before As Integer = f.List1.Items.Count
+				f.Sync.PerformClick()
+				Dim again As String() = Lines(f).Skip(before).ToArray()
+				Assert.Equal(4, again.Count(Function(l) l.StartsWith("Source File is not newer than destination file. ")))
+				Assert.DoesNotContain(again, Function(l) l.Contains("Completed Successfully. "))
+			End Sub)
+	End Sub
+
+	<Fact>
 	Public Sub FileSynchronizeAndTheTraysSynchronizeSync()
 		Dim pc As String = NewFolder()
 		Dim device As String = Setup("PCDir.txt", pc, "SPDir.txt", "\Docs")
