@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Builds everything, then runs all the tests under Mono on an X display of their own (Xvfb with a
-# window manager), with a fresh HOME, so that SymeTec starts on a fresh trial.
+# window manager and a system tray), with a fresh HOME, so that SymeTec starts on a fresh trial.
 set -euo pipefail
 cd "$(dirname "$0")"
 ./build.sh
@@ -14,8 +14,11 @@ xvfb=$!
 sleep 1
 openbox >/dev/null 2>&1 &
 wm=$!
+# A system tray, as a desktop has: the program's tray icon docks there.
+trayer --edge bottom --align right --SetDockType false >/dev/null 2>&1 &
+tray=$!
 home=$(mktemp -d)
-trap 'kill $wm $xvfb 2>/dev/null; rm -rf "$home"' EXIT
+trap 'kill $tray $wm $xvfb 2>/dev/null; rm -rf "$home"' EXIT
 export HOME="$home" MONO_IOMAP=all
 
 total=0; failed=0; skipped=0

@@ -6,6 +6,9 @@ Partial Class Form1
 			If Not components Is Nothing Then
 				components.Dispose()
 			End If
+			' Under Mono the tray icon is not in the component list: left to its finalizer, it is
+			' taken off the tray after the message loop has ended, which throws or hangs.
+			NotifyIcon1.Dispose()
 		End If
 		MyBase.Dispose(Disposing)
 	End Sub

@@ -31,6 +31,7 @@ Public Class WindowTests
 			Dim firstWindow As Integer = FindWindow(Nothing, Title)
 			second = StartProgram("")
 			Assert.True(first.WaitForExit(60000), "the first copy goes on")
+			Assert.Equal(0, first.ExitCode)
 			Assert.True(WaitFor(Function() FindWindow(Nothing, Title) <> 0 AndAlso FindWindow(Nothing, Title) <> firstWindow))
 			Assert.False(second.HasExited)
 		Finally
