@@ -270,11 +270,24 @@ namespace vbskpro
             m_ConnectionPointContainer = (UCOMIConnectionPointContainer)RCW;
         }
         /// <summary>
-        /// Only suppresses finalization; advised sinks and the connection point stay in place until
-        /// their handlers are removed.
+        /// Unadvises the sinks still advised and releases the connection point, as removing the last
+        /// handler does.
         /// </summary>
         public void Dispose()
         {
+            lock (this)
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (__Skinner_SinkHelper helper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
             GC.SuppressFinalize(this);
         }
     }
@@ -383,8 +396,22 @@ namespace vbskpro
         {
             m_ConnectionPointContainer = (UCOMIConnectionPointContainer)RCW;
         }
+        // Same release as the skinner provider's Dispose.
         public void Dispose()
         {
+            lock (this)
+            {
+                if (m_ConnectionPoint != null)
+                {
+                    foreach (__CTimer_SinkHelper helper in m_aEventSinkHelpers)
+                    {
+                        m_ConnectionPoint.Unadvise(helper.m_dwCookie);
+                    }
+                    System.Runtime.InteropServices.Marshal.ReleaseComObject(m_ConnectionPoint);
+                    m_ConnectionPoint = null;
+                    m_aEventSinkHelpers = null;
+                }
+            }
             GC.SuppressFinalize(this);
         }
     }

@@ -54,5 +54,23 @@ namespace vbskpro.Tests
             Assert.Equal(new[] { 42 }, control.Unadvised);
             Assert.IsType<__Skinner_SinkHelper>(control.Sinks[43]);
         }
+
+        [Fact]
+        public void DisposingAProviderUnadvisesTheSinksStillAdvised()
+        {
+            var control = new ConnectionPoint();
+            var skinner = new __Skinner_EventProvider(control);
+            ((__Skinner_Event)skinner).HelpButtonClick += () => { };
+            ((__Skinner_Event)skinner).CustomButtonClick += () => { };
+            var timer = new __CTimer_EventProvider(control);
+            ((__CTimer_Event)timer).ThatTime += () => { };
+
+            // The test's connection point is no COM object, so releasing it throws once the sinks
+            // are unadvised.
+            Assert.Throws<ArgumentException>(() => skinner.Dispose());
+            Assert.Throws<ArgumentException>(() => timer.Dispose());
+            Assert.Equal(new[] { 42, 43, 44 }, control.Unadvised);
+            Assert.Empty(control.Sinks);
+        }
     }
 }
