@@ -555,9 +555,10 @@ NO4:
 NO5:
         Catch ex As Exception
 
-            ' Any exception ends the whole run here, with no message shown. That includes a
+            ' Any exception ends the whole run here, and its message is shown. That includes a
             ' missing PCDirN.txt or spdirN.txt, which FileOpen in Input mode cannot open. Pairs
             ' after the failing one are not synced.
+            MsgBox(ex.Message)
             Me.Sync.Enabled = True
             Exit Sub
         End Try

@@ -196,12 +196,11 @@ Partial Friend Class Form1
 
     Public Shared Function findPreviousInstance() As Boolean
 
-        'searches for process with same name.
+        'searches for process with same name: when another one runs, this copy exits.
 
         If UBound(System.Diagnostics.Process.GetProcessesByName( _
             System.Diagnostics.Process.GetCurrentProcess.ProcessName)) > 0 Then
-
-        Else
+            findPreviousInstance = True
             System.Windows.Forms.Application.Exit()
         End If
     End Function

@@ -64,6 +64,9 @@ Friend Class frmSphoneDir
         Dim path As Object
         Dim Tempmm As Object
 
+        ' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+        ' the connection messages, nor the empty selection that clearing the list leaves.
+        If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
         cmdUp.Enabled = True
         ' The dialog must be shown with a Form1 owner, because every chosen path is copied into
         ' its txtSPVpath.
@@ -88,8 +91,7 @@ Friend Class frmSphoneDir
                 End If
             Next i
 
-            ' Selecting the trailing blank item gives an empty path, so the next listing is
-            ' "\*.*".
+            ' A trailing blank item ends the listing; selecting it opens nothing.
             lstFiles.Items.Add("")
         Else
             lstFiles.Items.Add("Unable to Get File List.")

@@ -116,6 +116,9 @@ err_path:
         Dim oArray As Object
 
 		
+		' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+		' the connection messages, nor the empty selection that clearing the list leaves.
+		If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
 		cmdUp.Enabled = True
 		
 		pcpath = Replace(lstFiles.Text, "\\", "\")
@@ -127,8 +130,7 @@ err_path:
 		
 		lstFiles.Items.Clear()
 		
-		' The selected entry is used as the folder to open. Picking the blank entry gives an empty
-		' path and a pattern of "\*.*".
+		' The selected entry is used as the folder to open.
 		If SregoCETPx1.GetFileList(tmppctxt & "\*.*", oArray, iArray, cnt) Then
 			For i = 0 To CInt(cnt - 1)
 				If iArray(i) = 0 Then

@@ -105,6 +105,9 @@ Friend Class frmSphonedir2
 	
 	Private Sub lstFiles_DoubleClick(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.DoubleClick
 		
+		' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+		' the connection messages, nor a double click where nothing is selected.
+		If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
 		cmdUp.Enabled = True
 		
 		Dim strPath As String

@@ -91,6 +91,9 @@ Friend Class frmSphonedir3
 	End Sub
 	
 	Private Sub lstFiles_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.SelectedIndexChanged
+		' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+		' the connection messages, nor the empty selection that clearing the list leaves.
+		If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
 		cmdUp.Enabled = True
 		
 		Dim strDir As String

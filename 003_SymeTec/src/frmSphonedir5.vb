@@ -75,6 +75,9 @@ Friend Class frmSphonedir5
 		Dim strPath As String
 		Dim strPath2 As String
 		
+		' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+		' the connection messages, nor the empty selection that clearing the list leaves.
+		If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
 		cmdUp.Enabled = True
 		
 		' Change double backslash to single backslash.

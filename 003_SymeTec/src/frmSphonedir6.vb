@@ -74,6 +74,9 @@ ErrHandler:
     Private Sub lstFiles_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.SelectedIndexChanged
 
 
+        ' Only a device folder, a path from its root, is opened and saved: not the blank entry,
+        ' the connection messages, nor the empty selection that clearing the list leaves.
+        If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
         cmdUp.Enabled = True
         Dim Temp, strFilePath, strFiletoFind, strDir As String
         Dim strFileName, strAttribute, varSize, varAttribute As Object

@@ -32,6 +32,12 @@ Public Class FolderTests
 							 dlg.lstFiles.SelectedItem = "\Docs\Sub"
 							 Assert.Equal("\Docs\Sub", f.txtSPVpath.Text)
 							 Assert.Equal("\Docs\Sub", Saved("SPDir.txt"))
+							 ' Neither the blank entry nor the empty selection that clearing the list leaves on
+							 ' Windows (Mono raises no event for it) is a folder.
+							 dlg.lstFiles.SelectedItem = ""
+							 dlg.lstFiles.SelectedIndex = -1
+							 Assert.Equal("\Docs\Sub", dlg.txtSphonePath.Text)
+							 Assert.Equal("\Docs\Sub", Saved("SPDir.txt"))
 							 dlg.cmdUp.PerformClick()
 							 Assert.Equal("\Docs", dlg.txtSphonePath.Text)
 							 Assert.True(dlg.cmdUp.Enabled)
@@ -87,8 +93,13 @@ Public Class FolderTests
 					If i = 1 Then DoubleClick(browser.lstFiles)
 					Assert.Equal("\Docs", spBoxes(i - 1).Text)
 					Assert.Equal("\Docs", Saved("SPDir" & i & ".txt"))
+					browser.lstFiles.SelectedItem = ""
+					If i = 1 Then DoubleClick(browser.lstFiles)
+					browser.lstFiles.SelectedIndex = -1
+					Assert.Equal("\Docs", Saved("SPDir" & i & ".txt"))
 					browser.cmdUp.PerformClick()
 					Assert.Equal("\", spBoxes(i - 1).Text)
+					Assert.Equal("\", Saved("SPDir" & i & ".txt"))
 					Assert.False(browser.cmdUp.Enabled)
 					browser.Command1.PerformClick()
 					Assert.True(dirs.Enabled, "pair " & i)

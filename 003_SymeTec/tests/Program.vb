@@ -92,6 +92,24 @@ Friend Module Program
 		AddHandler Application.Idle, handler
 	End Sub
 
+	''' <summary>
+	''' Runs action and gives the text of the message box the program shows meanwhile, which it closes,
+	''' or Nothing when none shows.
+	''' </summary>
+	Function MessageShownBy(ByVal action As Action) As String
+		Dim text As String = Nothing
+		Dim handler As EventHandler = Sub(sender As Object, e As EventArgs)
+										  Dim box As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(o) o.GetType().Name = "MessageBoxForm")
+										  If box Is Nothing OrElse text IsNot Nothing Then Return
+										  text = String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) CStr(field.GetValue(box))))
+										  box.Close()
+									  End Sub
+		AddHandler Application.Idle, handler
+		action()
+		RemoveHandler Application.Idle, handler
+		Return text
+	End Function
+
 	''' <summary>Starts SymeTec from this folder in a process of its own, with the README's start command.</summary>
 	Function StartProgram(ByVal args As String) As Process
 		Dim info As New ProcessStartInfo("bash", """" & Path.GetFullPath(Path.Combine(Folder, "../../../../../start.sh")) & """ " & args)

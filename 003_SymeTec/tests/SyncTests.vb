@@ -132,6 +132,17 @@ Public Class SyncTests
 	End Sub
 
 	<Fact>
+	Public Sub ASyncThatFailsSaysWhyAndIsEnabledAgain()
+		Dim pc As String = NewFolder()
+		Setup("PCDir.txt", pc, "SPDir.txt", "\Docs")
+		Run(Sub(f As Form1)
+				File.Delete(Path.Combine(Folder, "PCDir3.txt"))
+				Assert.Contains("PCDir3.txt", MessageShownBy(AddressOf f.Sync.PerformClick))
+				Assert.True(f.Sync.Enabled)
+			End Sub)
+	End Sub
+
+	<Fact>
 	Public Sub WithNoDeviceBothDirectionsReportNoFilesAndSyncIsEnabledAgain()
 		Dim pc As String = NewFolder()
 		Dim device As String = Setup("PCDir.txt", pc, "SPDir.txt", "\Docs")

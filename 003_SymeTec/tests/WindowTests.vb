@@ -41,6 +41,16 @@ Public Class WindowTests
 	End Sub
 
 	<Fact>
+	Public Sub AloneFindPreviousInstanceFindsNoneAndLeavesTheProgramRunning()
+		Setup()
+		Run(Sub(f As Form1)
+				Assert.False(Form1.findPreviousInstance())
+				Application.DoEvents()
+				Assert.True(f.Visible)
+			End Sub)
+	End Sub
+
+	<Fact>
 	Public Sub MinimizeAndTheTrayHideAndShowTheWindowAboutShowsTheVersionAndTheTimerSetsTheTrayIcon()
 		Setup()
 		Run(Sub(f As Form1)
@@ -53,14 +63,7 @@ Public Class WindowTests
 				Assert.False(f.Visible)
 				f.MenuItem2.PerformClick()
 
-				Dim text As String = Nothing
-				WhenIdle(Sub()
-							 Dim box As Form = Application.OpenForms.Cast(Of Form)().Last()
-							 text = String.Join("|", box.GetType().GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Where(Function(field) field.FieldType Is GetType(String)).Select(Function(field) CStr(field.GetValue(box))))
-							 box.Close()
-						 End Sub)
-				f.About.PerformClick()
-				Assert.Contains("Version 1.0.1", text)
+				Assert.Contains("Version 1.0.1", MessageShownBy(AddressOf f.About.PerformClick))
 
 				Dim icon As Drawing.Icon = f.NotifyIcon1.Icon
 				Assert.True(WaitFor(Function()
