@@ -38,6 +38,8 @@ Partial Friend Class Form1
         Try
             sPcDir = txtPCDir.Text
             sSpVDir = txtSPVpath.Text
+            ' Ctr is the first line of List1 not yet logged.
+            Ctr = List1.Items.Count
             ' DoEvents lets the list, labels and progress bar repaint between the blocking control
             ' calls.
             System.Windows.Forms.Application.DoEvents()
@@ -91,8 +93,8 @@ Partial Friend Class Form1
 
             End If
             Me.List1.Items.Add("")
-            ' List1 is never cleared in this handler. Each saved pair's log write therefore
-            ' appends every earlier line again, including the main pair's lines.
+            ' List1 is never cleared in this handler, so each log write starts at Ctr and moves it
+            ' on: no line is logged twice.
             If chkLogSync.CheckState = CheckState.Checked Then
                 ' FreeFile returns an unused file number, so the log channel never collides with
                 ' channel 1, which is used for the pair files.
@@ -100,12 +102,13 @@ Partial Friend Class Form1
                 ' Append mode creates sync.log if it does not exist, and otherwise adds to its
                 ' end.
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     ' WriteLine wraps each string in double quotes. A blank separator item is
                     ' written as a line holding "" (two quote characters).
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
             ProgressBar.Value = 0
@@ -201,10 +204,11 @@ Partial Friend Class Form1
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
             Me.ProgressBar.Value = 0
@@ -286,10 +290,11 @@ NO1:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
             Me.ProgressBar.Value = 0
@@ -370,10 +375,11 @@ NO2:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
 
@@ -456,10 +462,11 @@ NO3:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
             Me.ProgressBar.Value = 0
@@ -542,10 +549,11 @@ NO4:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = 0 To List1.Items.Count - 1
+                For Btn = Ctr To List1.Items.Count - 1
                     WriteLine(iFilePC, GetItemString(List1, Btn))
                 Next Btn
                 FileClose(iFilePC)
+                Ctr = List1.Items.Count
             End If
 
             Me.ProgressBar.Value = 0

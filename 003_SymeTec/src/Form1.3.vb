@@ -108,6 +108,8 @@ Partial Friend Class Form1
 	End Sub
 
 	Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+		' The icon shown before this tick is disposed once the new one is in place.
+		Dim OldIcon As System.Drawing.Icon = NotifyIcon1.Icon
 
 		If T = False Then
 			NotifyIcon1.Icon = New System.Drawing.Icon(System.Windows.Forms.Application.StartupPath & "\rss.ico")
@@ -116,6 +118,7 @@ Partial Friend Class Form1
 			NotifyIcon1.Icon = New System.Drawing.Icon(System.Windows.Forms.Application.StartupPath & "\rss.ico")
 			T = False
 		End If
+		If Not OldIcon Is Nothing Then OldIcon.Dispose()
 		' Turning the timer off and on again restarts its interval count.
 		Timer1.Enabled = False
 		Timer1.Enabled = True
@@ -489,6 +492,8 @@ Partial Friend Class Form1
 		RegOpenKey(LOCALMACHINE, "SOFTWARE\Microsoft\Windows CE Services", KeyVal2)
 		RegOpenKey(KeyVal2, "AutoStartOnConnect", KeyVal)
 		RegQueryValueEx(KeyVal, "SymeTec", 0, 1, RegDir, Len(RegDir))
+		RegCloseKey(KeyVal)
+		RegCloseKey(KeyVal2)
 		txtChkBx.Text = RegDir
 
 		RegVar1 = Trim(txtChkBx.Text)

@@ -27,6 +27,7 @@ Partial Friend Class Form1
 	Private Declare Function RegQueryValueEx Lib "advapi32.dll" Alias "RegQueryValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal lpReserved As Integer, ByRef lpType As Integer, ByVal lpData As String, ByRef lpcbData As Integer) As Integer
 	Private Declare Function RegSetValueEx Lib "advapi32.dll" Alias "RegSetValueExA" (ByVal hKey As Integer, ByVal lpValueName As String, ByVal Reserved As Integer, ByVal dwType As Integer, ByVal lpData As String, ByVal cbData As Integer) As Integer
 	Private Declare Function RegDeleteValue Lib "advapi32.dll" Alias "RegDeleteValueA" (ByVal hKey As Integer, ByVal lpValueName As String) As Integer
+	Private Declare Function RegCloseKey Lib "advapi32.dll" (ByVal hKey As Integer) As Integer
 	Private Declare Function SHBrowseForFolder Lib "shell32.dll" Alias "SHBrowseForFolderA" (ByRef lpBrowseInfo As BrowseInfo) As Integer
 	Private Declare Function SHGetPathFromIDList Lib "shell32.dll" Alias "SHGetPathFromIDListA" (ByVal pidl As Integer, ByVal pszPath As String) As Integer
 	Private Declare Sub CoTaskMemFree Lib "ole32.dll" (ByVal pv As Integer)
@@ -444,6 +445,8 @@ ProgressBar.Value = 0
 			' Type 1 is a string value (REG_SZ). The length passed is Len of the command line, in
 			' characters.
 			RegSetValueEx(rstartonconnect, "SymeTec", 0, 1, StartExe, Len(StartExe))
+			RegCloseKey(rstartonconnect)
+			RegCloseKey(rstart)
             StartSmart.CheckState = System.Windows.Forms.CheckState.Checked
 		End If
 		
@@ -452,6 +455,8 @@ ProgressBar.Value = 0
 			RegOpenKey(LOCALMACHINE, "SOFTWARE\Microsoft\Windows CE Services", rstart)
 			RegOpenKey(rstart, "AutoStartOnConnect", rstartonconnect)
 			RegDeleteValue(rstartonconnect, "SymeTec")
+			RegCloseKey(rstartonconnect)
+			RegCloseKey(rstart)
 		End If
 	
 	End Sub

@@ -6,6 +6,7 @@ Public Class Initialize
             myForm = New Form1()
             Application.Run(myForm)
         Catch ex As Exception
+            MsgBox(ex.Message)
             Application.Exit()
         End Try
     End Sub

@@ -119,6 +119,15 @@ int RegSetValueExA(unsigned int hKey, const char *lpValueName, unsigned int Rese
     return ERROR_SUCCESS;
 }
 
+int RegCloseKey(unsigned int hKey)
+{
+    if (hKey < 1 || hKey > MAX_KEYS || !keys[hKey - 1])
+        return ERROR_INVALID_HANDLE;
+    free(keys[hKey - 1]);
+    keys[hKey - 1] = NULL;
+    return ERROR_SUCCESS;
+}
+
 int RegDeleteValueA(unsigned int hKey, const char *lpValueName)
 {
     char buf[4096], path[4096];
