@@ -4,7 +4,7 @@
 # (SREGOCETPX_DEVICE, else Device beside the program) and ActiveSync's AutoStartOnConnect key in the
 # stand-in registry (WIN32_REGISTRY, else $HOME/.win32-registry).
 set -euo pipefail
-app="${SYMETEC_DIR:-$(cd "$(dirname "$0")" && pwd)/003_SymeTec/src/bin/Debug/net48}"
+app="${SYMETEC_DIR:-$(cd "$(dirname "$0")" && pwd)/SymeTec/src/bin/Debug/net48}"
 mkdir -p "${SREGOCETPX_DEVICE:-$app/Device}"
 mkdir -p "${WIN32_REGISTRY:-$HOME/.win32-registry}/HKEY_LOCAL_MACHINE/SOFTWARE/Microsoft/Windows CE Services/AutoStartOnConnect"
 # Mono names another process after its executable file: run through a copy of mono called SymeTec,
