@@ -237,7 +237,7 @@ namespace Axvbskpro {
                 }
                 // The control returns an OLE picture; AxHost converts it to a System.Drawing.Image
                 // so callers never handle the COM picture directly.
-                return AxHost.GetPictureFromIPicture(((object)(this.ocx.SkinPicture)));
+                return AxHost.GetPictureFromIPicture(this.ocx.SkinPicture);
             }
             set {
                 if ((this.ocx == null)) {
@@ -279,7 +279,7 @@ namespace Axvbskpro {
                     throw new AxHost.InvalidActiveXStateException("TitleBarFont", AxHost.ActiveXInvokeKind.PropertyGet);
                 }
                 // The OLE font from the control is converted to a System.Drawing.Font.
-                return AxHost.GetFontFromIFont(((object)(this.ocx.TitleBarFont)));
+                return AxHost.GetFontFromIFont(this.ocx.TitleBarFont);
             }
             set {
                 if ((this.ocx == null)) {
@@ -1042,7 +1042,7 @@ namespace Axvbskpro {
             }
             // The picture returned by the control's method is converted from an OLE picture to a
             // managed Image before it is returned.
-            return AxHost.GetPictureFromIPicture(((object)(this.ocx.ExtractSkinPicture())));
+            return AxHost.GetPictureFromIPicture(this.ocx.ExtractSkinPicture());
         }
         /// <summary>
         /// Invokes SaveValuesToRegistry on the ActiveX control.
@@ -1080,7 +1080,7 @@ namespace Axvbskpro {
             }
             // Read only access to the form icon, converted from the control's OLE picture to a
             // managed Image.
-            return AxHost.GetPictureFromIPicture(((object)(this.ocx.get_FormIcon())));
+            return AxHost.GetPictureFromIPicture(this.ocx.get_FormIcon());
         }
         /// <summary>
         /// Invokes About on the ActiveX control.

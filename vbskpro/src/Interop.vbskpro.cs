@@ -90,12 +90,10 @@ namespace vbskpro
 
         void Init()
         {
-            UCOMIConnectionPoint pCP = null;
             // The IID of the outgoing event interface; FindConnectionPoint looks up the connection
             // point by it.
-            Guid IID___Skinner_Event = new Guid(0x014DCEC2, 0xB522, 0x11D6, 0x82, 0xC2, 0x00, 0x00, 0x21, 0xB7, 0x42, 0x50);
-            m_ConnectionPointContainer.FindConnectionPoint(ref IID___Skinner_Event, out pCP);
-            m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+            Guid IID___Skinner_Event = typeof(__Skinner).GUID;
+            m_ConnectionPointContainer.FindConnectionPoint(ref IID___Skinner_Event, out m_ConnectionPoint);
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         // Handler Add method
@@ -113,11 +111,9 @@ namespace vbskpro
                 // Each handler gets its own sink and its own Advise call, so adding the same
                 // handler twice makes two connections and fires it twice.
                 __Skinner_SinkHelper helper = new __Skinner_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
                 // The cookie is kept on the sink because Unadvise needs it to drop exactly this
                 // connection.
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_ChangeSkinDialogHelpClickDelegate = handler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -166,9 +162,7 @@ namespace vbskpro
                     Init();
                 }
                 __Skinner_SinkHelper helper = new __Skinner_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_CustomButtonClickDelegate = handler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -211,9 +205,7 @@ namespace vbskpro
                     Init();
                 }
                 __Skinner_SinkHelper helper = new __Skinner_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_HelpButtonClickDelegate = handler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -333,10 +325,8 @@ namespace vbskpro
         /// </summary>
         void Init()
         {
-            UCOMIConnectionPoint pCP = null;
-            Guid IID___CTimer_Event = new Guid(0x014DCECC, 0xB522, 0x11D6, 0x82, 0xC2, 0x00, 0x00, 0x21, 0xB7, 0x42, 0x50);
-            m_ConnectionPointContainer.FindConnectionPoint(ref IID___CTimer_Event, out pCP);
-            m_ConnectionPoint = (UCOMIConnectionPoint)pCP;
+            Guid IID___CTimer_Event = typeof(__CTimer).GUID;
+            m_ConnectionPointContainer.FindConnectionPoint(ref IID___CTimer_Event, out m_ConnectionPoint);
             m_aEventSinkHelpers = new System.Collections.ArrayList();
         }
         // Handler Add method
@@ -352,9 +342,7 @@ namespace vbskpro
                     Init();
                 }
                 __CTimer_SinkHelper helper = new __CTimer_SinkHelper();
-                int cookie = 0;
-                m_ConnectionPoint.Advise(helper, out cookie);
-                helper.m_dwCookie = cookie;
+                m_ConnectionPoint.Advise(helper, out helper.m_dwCookie);
                 helper.m_ThatTimeDelegate = handler;
                 m_aEventSinkHelpers.Add(helper);
             }
@@ -446,9 +434,9 @@ namespace vbskpro
         [DispId(1745027073), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]
         public virtual extern void set_Interval([In, Out] ref int p0);
         /// <summary>
-        /// TypeLibFunc 0x40 marks this method hidden in the type library.
+        /// FHidden marks this method hidden in the type library.
         /// </summary>
-        [DispId(1610809347), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc((short)0x40)]
+        [DispId(1610809347), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), TypeLibFunc(TypeLibFuncFlags.FHidden)]
         public virtual extern void PulseTimer();
         public virtual extern event __CTimer_ThatTimeEventHandler ThatTime;
     }

@@ -7,12 +7,12 @@ namespace vbskpro
     /// <summary>
     /// Runtime-callable wrapper for the skinning control's coclass. ClassInterface None means .NET
     /// generates no class interface of its own, so every member reached through this type comes
-    /// from the listed COM interfaces. TypeLibType 32 marks the coclass as a control. Events are
+    /// from the listed COM interfaces. FControl marks the coclass as a control. Events are
     /// raised through the __Skinner source interface.
     /// </summary>
     [GuidAttribute("C5743C29-5CAB-11D6-82C2-000021B74250")]
-    [TypeLibTypeAttribute(((short)(32)))]
-    [ClassInterfaceAttribute(((short)(0)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FControl)]
+    [ClassInterfaceAttribute(ClassInterfaceType.None)]
     [ComImportAttribute()]
     [ComSourceInterfacesAttribute("vbskpro.__Skinner\0\0")]
     public class SkinnerClass : _Skinner, Skinner, __Skinner_Event, _ISubclass
@@ -84,59 +84,59 @@ namespace vbskpro
         public virtual extern uint get_BodyForeColor();
         
         /// <summary>
-        /// TypeLibFunc 512 flags this property as the default one shown in design-time tools. It
+        /// FUiDefault flags this property as the default one shown in design-time tools. It
         /// does not change the marshalling.
         /// </summary>
         [DispIdAttribute(1745027125)]
-        [TypeLibFuncAttribute(((short)(512)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FUiDefault)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_Skin([In] [Out] ref skSkinConstants p0);
         
         [DispIdAttribute(1745027125)]
-        [TypeLibFuncAttribute(((short)(512)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FUiDefault)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern skSkinConstants get_Skin();
         
         /// <summary>
         /// DispId -552 is the standard OLE about-box dispatch id that containers call to show the
-        /// control's about box. Flag 64 hides it from browsers, but it is still callable.
+        /// control's about box. FHidden hides it from browsers, but it is still callable.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(64)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         [DispIdAttribute(-552)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         public virtual extern void About();
         
         /// <summary>
-        /// Flag 1024 marks the member as non-browsable. This applies to this member and to the
+        /// FNonBrowsable marks the member as non-browsable. This applies to this member and to the
         /// ChSD_ members below, so they are left out of property grids but work at run time.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027096)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_FormIcon([MarshalAs(UnmanagedType.Interface)] [In] [Out] ref stdole.StdPicture p0);
         
         [return: MarshalAs(UnmanagedType.Interface)]
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027096)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern stdole.StdPicture get_FormIcon();
         
         /// <summary>
-        /// This member is hidden (flag 64) like About. It is kept here so that its DispId stays
+        /// This member is hidden (FHidden) like About. It is kept here so that its DispId stays
         /// bound.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(64)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027095)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_Licencia();
         
-        [TypeLibFuncAttribute(((short)(64)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         [DispIdAttribute(1745027095)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
@@ -168,37 +168,37 @@ namespace vbskpro
         /// This property is a plain int whose meaning the component defines. No enum is exposed for
         /// it, and the same applies to ChSD_HelpButtonBehavior.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027090)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern int get_ChSD_UserAvailableOptions();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027090)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_UserAvailableOptions([In] [Out] ref int p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027089)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern bool get_ChSD_ShowHelpButton();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027089)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_ShowHelpButton([In] [Out] ref bool p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027088)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern int get_ChSD_HelpButtonBehavior();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027088)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
@@ -208,182 +208,182 @@ namespace vbskpro
         /// The BStr marshalling converts the string to and from a COM BSTR. A null .NET string is
         /// passed as a null BSTR.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027087)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_FormCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027087)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_FormCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027086)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_ManualSetFrameCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027086)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_ManualSetFrameCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027085)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_TitleBarSkinComboBoxCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027085)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_TitleBarSkinComboBoxCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027084)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_TitleBarForeColorSetCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027084)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_TitleBarForeColorSetCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027083)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_BodySkinComboBoxCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027083)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_BodySkinComboBoxCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027082)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_BodyForeColorSetCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027082)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_BodyForeColorSetCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027081)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_ChangeForeColorCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027081)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_ChangeForeColorCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027080)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_SaveToFileCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027080)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_SaveToFileCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027079)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_LoadFromFileCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027079)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_LoadFromFileCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027078)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_UseSkinFileCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027078)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_UseSkinFileCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027077)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_OkCommandButtonCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027077)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_OkCommandButtonCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027076)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_CancelCommandButtonCaption();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027076)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_CancelCommandButtonCaption([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [return: MarshalAs(UnmanagedType.BStr)]
         [DispIdAttribute(1745027075)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern string get_ChSD_SkinsFolder();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027075)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern void set_ChSD_SkinsFolder([MarshalAs(UnmanagedType.BStr)] [In] [Out] ref string p0);
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027074)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
         public virtual extern bool get_ChSD_SaveSkinsFolder();
         
-        [TypeLibFuncAttribute(((short)(1024)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
         [DispIdAttribute(1745027074)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         [SpecialNameAttribute()]
@@ -513,11 +513,11 @@ namespace vbskpro
     }
     
     /// <summary>
-    /// This dispatch interface is dual, hidden and non-extensible (flags 4304). Members must keep
+    /// This dispatch interface is dual, hidden and non-extensible. Members must keep
     /// their declared order, because early-bound calls go through vtable slots.
     /// </summary>
     [GuidAttribute("014DCECA-B522-11D6-82C2-000021B74250")]
-    [TypeLibTypeAttribute(((short)(4304)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     [ComImportAttribute()]
     public interface _CTimer
     {
@@ -559,9 +559,9 @@ namespace vbskpro
         void set_Interval([In] [Out] ref int p0);
         
         /// <summary>
-        /// PulseTimer is hidden (flag 64) but still callable through the interface.
+        /// PulseTimer is hidden (FHidden) but still callable through the interface.
         /// </summary>
-        [TypeLibFuncAttribute(((short)(64)))]
+        [TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
         [DispIdAttribute(1610809347)]
         [MethodImplAttribute(MethodImplOptions.InternalCall)]
         void PulseTimer();

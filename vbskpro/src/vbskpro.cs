@@ -1,3 +1,5 @@
+using System.Runtime.InteropServices;
+
 namespace vbskpro {
 
   /// <summary>
@@ -8,7 +10,7 @@ namespace vbskpro {
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
   [System.Runtime.InteropServices.GuidAttribute("014DCEC9-B522-11D6-82C2-000021B74250")]
-  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
   public interface _GSubclass {
     /// <summary>
     /// Registers iwp to receive iMsg for the window hwnd. The sink is passed by ref, as the type
@@ -44,7 +46,7 @@ namespace vbskpro {
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
   [System.Runtime.InteropServices.GuidAttribute("014DCEBA-B522-11D6-82C2-000021B74250")]
-  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
   public interface _ISubclass {
     /// <summary>
     /// Return the value the message expects as its result. For messages the handler does not
@@ -63,7 +65,7 @@ namespace vbskpro {
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
   [System.Runtime.InteropServices.GuidAttribute("014DCEBD-B522-11D6-82C2-000021B74250")]
-  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4304)]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
   public interface _Skinner {
     /// <summary>
     /// Keeps the skinned window above other windows while true.
@@ -122,12 +124,12 @@ namespace vbskpro {
     /// DispId with get_Skin below.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027125)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)512)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FUiDefault)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_Skin([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref vbskpro.skSkinConstants p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027125)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)512)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FUiDefault)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     vbskpro.skSkinConstants get_Skin();
     
@@ -136,7 +138,7 @@ namespace vbskpro {
     /// hidden from browsing.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(-552)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void About();
     
@@ -145,12 +147,12 @@ namespace vbskpro {
     /// as an interface reference, by ref.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027096)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_FormIcon([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)] ref stdole.StdPicture p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027096)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.Interface)]
     stdole.StdPicture get_FormIcon();
@@ -159,13 +161,13 @@ namespace vbskpro {
     /// Hidden string property marshalled as a BSTR. A null string crosses as a null BSTR.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027095)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_Licencia();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027095)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)64)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FHidden)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_Licencia([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
@@ -199,12 +201,12 @@ namespace vbskpro {
     /// come from the component.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027090)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     int get_ChSD_UserAvailableOptions();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027090)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_UserAvailableOptions([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref int p0);
     
@@ -213,22 +215,22 @@ namespace vbskpro {
     /// ChSD_HelpButtonBehavior.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027089)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     bool get_ChSD_ShowHelpButton();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027089)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_ShowHelpButton([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027088)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     int get_ChSD_HelpButtonBehavior();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027088)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_HelpButtonBehavior([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref int p0);
     
@@ -237,134 +239,134 @@ namespace vbskpro {
     /// passed by ref on set.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027087)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_FormCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027087)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_FormCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027086)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_ManualSetFrameCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027086)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_ManualSetFrameCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027085)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_TitleBarSkinComboBoxCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027085)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_TitleBarSkinComboBoxCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_TitleBarForeColorSetCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027084)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_TitleBarForeColorSetCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027083)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_BodySkinComboBoxCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027083)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_BodySkinComboBoxCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027082)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_BodyForeColorSetCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027082)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_BodyForeColorSetCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027081)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_ChangeForeColorCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027081)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_ChangeForeColorCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_SaveToFileCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027080)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_SaveToFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027079)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_LoadFromFileCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027079)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_LoadFromFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027078)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_UseSkinFileCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027078)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_UseSkinFileCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027077)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_OkCommandButtonCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027077)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_OkCommandButtonCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027076)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_CancelCommandButtonCaption();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027076)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_CancelCommandButtonCaption([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
@@ -373,23 +375,23 @@ namespace vbskpro {
     /// there is kept.
     /// </summary>
     [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)]
     string get_ChSD_SkinsFolder();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027075)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_SkinsFolder([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] ref string p0);
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027074)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     bool get_ChSD_SaveSkinsFolder();
     
     [System.Runtime.InteropServices.DispIdAttribute(1745027074)]
-    [System.Runtime.InteropServices.TypeLibFuncAttribute((System.Int16)1024)]
+    [System.Runtime.InteropServices.TypeLibFuncAttribute(TypeLibFuncFlags.FNonBrowsable)]
     [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
     void set_ChSD_SaveSkinsFolder([System.Runtime.InteropServices.In] [System.Runtime.InteropServices.Out] ref bool p0);
     
@@ -515,8 +517,8 @@ namespace vbskpro {
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
   [System.Runtime.InteropServices.GuidAttribute("014DCECC-B522-11D6-82C2-000021B74250")]
-  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4240)]
-  [System.Runtime.InteropServices.InterfaceTypeAttribute((System.Int16)2)]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
+  [System.Runtime.InteropServices.InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
   public interface __CTimer {
     /// <summary>
     /// PreserveSig: the event is invoked without HRESULT-to-exception translation, as event sinks
@@ -539,8 +541,8 @@ namespace vbskpro {
   /// through it.
   /// </summary>
   [System.Runtime.InteropServices.ComImport]
-  [System.Runtime.InteropServices.TypeLibTypeAttribute((System.Int16)4240)]
-  [System.Runtime.InteropServices.InterfaceTypeAttribute((System.Int16)2)]
+  [System.Runtime.InteropServices.TypeLibTypeAttribute(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
+  [System.Runtime.InteropServices.InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
   [System.Runtime.InteropServices.GuidAttribute("014DCEC2-B522-11D6-82C2-000021B74250")]
   public interface __Skinner {
     /// <summary>
