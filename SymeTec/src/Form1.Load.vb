@@ -64,7 +64,6 @@ Partial Friend Class Form1
 	''' cancelled.
 	''' </summary>
 	Public Function BrowseForFolder(ByRef OwnerForm As System.Windows.Forms.Form) As String
-		Dim Result As Integer
 		Dim BuffLen As Short
 		Dim r As Integer
 		Dim BrowseInfo As BrowseInfo
@@ -94,8 +93,7 @@ Partial Friend Class Form1
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 
 
-		Dim Result As String = BrowseForFolder(System.Windows.Forms.Form.ActiveForm)
-		txtPCDir.Text = Result
+		txtPCDir.Text = BrowseForFolder(System.Windows.Forms.Form.ActiveForm)
 
 	End Sub
 
@@ -130,39 +128,27 @@ Partial Friend Class Form1
 
 	Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
 		Dim KeyVal2, KeyVal As Integer
-		Dim P, Path, green As Object
-		Dim PCdir, SPdir, PCDirTime, SPDirTime As Object
+		Dim Prompt As Object
+		Dim PCdir, SPdir As Object
 		Dim PCdir1, SPdir1 As Object
-		Dim PCdir2, SPdir2, SPDirTime2, PCDirTime2 As Object
+		Dim PCdir2, SPdir2 As Object
 		Dim PCdir3, SPdir3 As Object
 		Dim PCdir4, SPdir4 As Object
-		Dim PCdir5, SPdir5, PCDirTime5, SPDirTime5 As Object
-		Dim pth, RegDir, CurrVers, RegVar, PCacc, SPacc, Year1, Year2, server, RegVar1 As String
-		Dim US, data, TestProcStr As String
-		Dim NewValue, value, varvalue As String
-		Dim reg_data As Object
-		Dim vl As String
-		Dim val_Renamed As Object
-		Dim val2 As Object
+		Dim PCdir5, SPdir5 As Object
+		Dim RegDir, RegVar, RegVar1 As String
+		Dim value, varvalue As String
 		Dim code As String
 
 		Dim Indate, DateOne As String
 		Dim StringDate, TimeDate As String
 		Dim ENCRYPTDate, ENCRYPTTime As String
 		Dim DECRYPTDate, DecryptTime As String
-		Dim strTestBrowser As String
-		Dim testStr As String
-		Dim DateValue As String
 		Dim dateTest As Object
-		Dim getwi As String
-		Dim lpWindowName As String
-		Dim lpClassName As String
-		Dim Temp As Short
 
 		Dim thumb As String
 		Dim myInt As String
 
-		Dim HKEYWIN As Integer
+		Dim hWnd As Integer
 		Dim i As Object
 
 		Dim ProcessA() As Diagnostics.Process
@@ -175,11 +161,9 @@ Partial Friend Class Form1
 			' The star changes this window's title, so FindWindow finds the other instance's
 			' window, not this one. The title is restored right after WM_CLOSE is sent.
 			Me.Text = "*" & Me.Text
-			lpClassName = vbNullString
-			lpWindowName = "Rubber Stamped Data Sync"
-			HKEYWIN = FindWindow(lpClassName, lpWindowName)
-			If HKEYWIN Then
-				Temp = SendMessage(HKEYWIN, WM_CLOSE, 0, 0)
+			hWnd = FindWindow(vbNullString, "Rubber Stamped Data Sync")
+			If hWnd Then
+				SendMessage(hWnd, WM_CLOSE, 0, 0)
 			End If
 			Me.Text = Mid(Me.Text, 2)
 		End If
@@ -191,8 +175,7 @@ Partial Friend Class Form1
 		taga(Me, xx, yy)
 		Timer1.Enabled = True
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir = PCdir
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		' Handle 1 is reused for every settings file, so each FileOpen needs the previous handle
 		' closed first. A missing file makes FileOpen throw.
 		FileClose(1)
@@ -210,12 +193,10 @@ Partial Friend Class Form1
 		' An empty file leaves the box showing the prompt text instead of a path.
 		If txtPCDir.Text = "" Then
 
-			txtPCDir.Text = green
+			txtPCDir.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
-		SPdir = SPdir
-		testStr = txtSPVpath.Text
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 
 		FileOpen(1, VB6.GetPath & "\SPDir.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -229,11 +210,10 @@ Partial Friend Class Form1
 
 		If txtSPVpath.Text = "" Then
 
-			txtSPVpath.Text = green
+			txtSPVpath.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir1 = PCdir1
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		FileClose(1)
 		FileOpen(1, VB6.GetPath & "\PCDir1.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -247,12 +227,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtpcdir1.Text = "" Then
 
-			frmDirectories.DefInstance.txtpcdir1.Text = green
+			frmDirectories.DefInstance.txtpcdir1.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
-		SPdir1 = SPdir1
-		testStr = frmDirectories.DefInstance.txtSPVpath1.Text
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 
 		FileOpen(1, VB6.GetPath & "\SPDir1.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -266,11 +244,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtSPVpath1.Text = "" Then
 
-			frmDirectories.DefInstance.txtSPVpath1.Text = green
+			frmDirectories.DefInstance.txtSPVpath1.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir2 = PCdir2
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		FileClose(1)
 		FileOpen(1, VB6.GetPath & "\PCDir2.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -284,13 +261,12 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtPCdir2.Text = "" Then
 
-			frmDirectories.DefInstance.txtPCdir2.Text = green
+			frmDirectories.DefInstance.txtPCdir2.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 		' Unlike the other pairs, an empty SPDir2.txt leaves SPdir2 holding the prompt text.
-		SPdir2 = green
-		testStr = frmDirectories.DefInstance.txtSPVpath2.Text
+		SPdir2 = Prompt
 
 		FileOpen(1, VB6.GetPath & "\SPDir2.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -304,11 +280,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtSPVpath2.Text = "" Then
 
-			frmDirectories.DefInstance.txtSPVpath2.Text = green
+			frmDirectories.DefInstance.txtSPVpath2.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir3 = PCdir3
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		FileClose(1)
 		FileOpen(1, VB6.GetPath & "\PCDir3.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -322,12 +297,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtPCdir3.Text = "" Then
 
-			frmDirectories.DefInstance.txtPCdir3.Text = green
+			frmDirectories.DefInstance.txtPCdir3.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
-		SPdir3 = SPdir3
-		testStr = frmDirectories.DefInstance.txtSPVpath3.Text
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 
 		FileOpen(1, VB6.GetPath & "\SPDir3.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -341,11 +314,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtSPVpath3.Text = "" Then
 
-			frmDirectories.DefInstance.txtSPVpath3.Text = green
+			frmDirectories.DefInstance.txtSPVpath3.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir4 = PCdir4
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		FileClose(1)
 		FileOpen(1, VB6.GetPath & "\PCDir4.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -359,12 +331,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtPCdir4.Text = "" Then
 
-			frmDirectories.DefInstance.txtPCdir4.Text = green
+			frmDirectories.DefInstance.txtPCdir4.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
-		SPdir4 = SPdir4
-		testStr = frmDirectories.DefInstance.txtSPVpath4.Text
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 
 		FileOpen(1, VB6.GetPath & "\SPDir4.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -378,11 +348,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtSPVpath4.Text = "" Then
 
-			frmDirectories.DefInstance.txtSPVpath4.Text = green
+			frmDirectories.DefInstance.txtSPVpath4.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The PC"
-		PCdir5 = PCdir5
+		Prompt = "Please Click On The Browse Button To Select A Directory On The PC"
 		FileClose(1)
 		FileOpen(1, VB6.GetPath & "\PCDir5.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -396,12 +365,10 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtPCdir5.Text = "" Then
 
-			frmDirectories.DefInstance.txtPCdir5.Text = green
+			frmDirectories.DefInstance.txtPCdir5.Text = Prompt
 		End If
 
-		green = "Please Click On The Browse Button To Select A Directory On The Smartphone"
-		SPdir5 = SPdir5
-		testStr = frmDirectories.DefInstance.txtSPVpath5.Text
+		Prompt = "Please Click On The Browse Button To Select A Directory On The Smartphone"
 
 		FileOpen(1, VB6.GetPath & "\SPDir5.txt", OpenMode.Input, OpenAccess.Default)
 
@@ -415,7 +382,7 @@ Partial Friend Class Form1
 
 		If frmDirectories.DefInstance.txtSPVpath5.Text = "" Then
 
-			frmDirectories.DefInstance.txtSPVpath5.Text = green
+			frmDirectories.DefInstance.txtSPVpath5.Text = Prompt
 		End If
 
 		FakeExit.Visible = False
@@ -426,8 +393,7 @@ Partial Friend Class Form1
 		' runs then, so the checkbox keeps its designer state.
 		If Len(code) > 0 Then
 		Else
-			P = "logfile"
-			SaveSetting("RSSYNC", "Settings", P, "0")
+			SaveSetting("RSSYNC", "Settings", "logfile", "0")
 		End If
 
 		If code = "1" Then
@@ -437,8 +403,7 @@ Partial Friend Class Form1
 		End If
 
 		Const animate As String = "ani.html"
-		Path = VB6.GetPath & "\" & animate
-		WebBrowser1.Navigate(CStr(Path))
+		WebBrowser1.Navigate(VB6.GetPath & "\" & animate)
 
 		' The first pass finds no stored start date. It writes today and today plus 30 days, both
 		' encrypted, and loops once more to read them back.

@@ -17,24 +17,15 @@ Partial Friend Class Form1
         ' the current one. The button stays disabled until the end of the Try or the Catch.
         Sync.Enabled = False
 
-        Dim Stamp As Object
-        Dim Stamp2 As Object
-        Dim sPcDir1 As String, sSpVDir1 As String, sPcDir As String, sSpVDir As String
-        Dim sStmp1 As String, MyDir As String, sPcDir2 As String, sSpVDir2 As String
-        Dim sStmp2 As String, sPcDir3 As String, sSpVDir3 As String, sPCDir4 As String, sspDir4 As String
-        Dim sStamp4 As String, sPcDir5 As String, sSpVDir5 As String, Sstamp5 As String
+        Dim PCLine As Object
+        Dim SPLine As Object
+        Dim sPcDir As String, sSpVDir As String
+        Dim sPairPCDir As String, MyDir As String
+        Dim sPairSPDir As String
         Dim iFilePC As Short
-        Dim iFileSP As Short
 
-        Dim iCount As Short
-        Dim iCount2 As Short
         Dim I As Short
         Dim Ctr As Short
-        Dim Btn As Short, Btn2 As Short
-        ' These are never assigned, so each is Nothing. They only give Stamp and Stamp2 a starting
-        ' value before the pair files are read.
-        Dim PCDir1, SPVDir1, PCDir2, SPVDir2, PCDir3 As Object
-        Dim SPVDir3, PCDir4, SPVDir4, PCDir5, SPVDir5 As Object
         Try
             sPcDir = txtPCDir.Text
             sSpVDir = txtSPVpath.Text
@@ -102,11 +93,11 @@ Partial Friend Class Form1
                 ' Append mode creates sync.log if it does not exist, and otherwise adds to its
                 ' end.
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
+                For I = Ctr To List1.Items.Count - 1
                     ' WriteLine wraps each string in double quotes. A blank separator item is
                     ' written as a line holding "" (two quote characters).
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If
@@ -115,7 +106,7 @@ Partial Friend Class Form1
             Picture1.Visible = False
             ProgressBar.Value = 0
             System.Windows.Forms.Application.DoEvents()
-            Stamp = PCDir1
+            PCLine = Nothing
 
             ' Closes channel 1 first so that FileOpen on the same number does not find it still
             ' open from an earlier pass.
@@ -123,29 +114,28 @@ Partial Friend Class Form1
 
             FileOpen(1, GetPath() & "\PCDir1.txt", OpenMode.Input)
 
-            ' Only the last line of the file is kept. If the file is empty, Stamp keeps the value
-            ' of PCDir1, which is Nothing.
+            ' Only the last line of the file is kept. If the file is empty, PCLine stays Nothing.
             Do While Not EOF(1)
-                Stamp = LineInput(1)
+                PCLine = LineInput(1)
             Loop
 
             ' Removes every double-quote character, so the stored text can be compared and passed
             ' as a path.
-            sStmp1 = Replace(Stamp, Chr(34), "")
+            sPairPCDir = Replace(PCLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            Stamp2 = SPVDir1
+            SPLine = Nothing
 
             FileClose(1)
 
             FileOpen(1, GetPath() & "\spdir1.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp2 = LineInput(1)
+                SPLine = LineInput(1)
             Loop
 
-            sStmp2 = Replace(Stamp2, Chr(34), "")
+            sPairSPDir = Replace(SPLine, ControlChars.Quote, "")
 
             FileClose(1)
 
@@ -153,11 +143,11 @@ Partial Friend Class Form1
             ' An unconfigured pair still holds the Browse prompt text. The comparison is exact and
             ' case-sensitive, so any other text is treated as a path. The GoTo skips straight to
             ' the next pair.
-            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+            If sPairPCDir = "Please Click On The Browse Button To Select A Directory On The PC" Then
                 GoTo NO1
             End If
 
-            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+            If sPairSPDir = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
                 GoTo NO1
             End If
 
@@ -169,7 +159,7 @@ Partial Friend Class Form1
             System.Windows.Forms.Application.DoEvents()
             ' Unlike the main pair, the device side is passed as stored, with no "\*.*" added. The
             ' PC side gets "\*.*" only for the push below.
-            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+            If SregoCETPx1.PullFileEx(sPairSPDir, sPairPCDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync From Device Completed Successfully.")
@@ -185,7 +175,7 @@ Partial Friend Class Form1
 
             Me.List1.Items.Add("")
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+            If SregoCETPx1.PushFileEx(sPairPCDir & "\*.*", sPairSPDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync To Device Completed Successfully.")
@@ -204,9 +194,9 @@ Partial Friend Class Form1
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                For I = Ctr To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If
@@ -219,36 +209,36 @@ Partial Friend Class Form1
 ' Start of saved pair 2. It is reached both after pair 1 finishes and when pair 1 is skipped.
 NO1:
             System.Windows.Forms.Application.DoEvents()
-            Stamp = PCDir2
+            PCLine = Nothing
             FileClose(1)
             FileOpen(1, GetPath() & "\PCDir2.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp = LineInput(1)
+                PCLine = LineInput(1)
             Loop
 
-            sStmp1 = Replace(Stamp, Chr(34), "")
+            sPairPCDir = Replace(PCLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            Stamp2 = SPVDir2
+            SPLine = Nothing
             FileClose(1)
             FileOpen(1, GetPath() & "\spdir2.txt", OpenMode.Input)
 
             Do While Not EOF(1)
-                Stamp2 = LineInput(1)
+                SPLine = LineInput(1)
             Loop
 
-            sStmp2 = Replace(Stamp2, Chr(34), "")
+            sPairSPDir = Replace(SPLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+            If sPairPCDir = "Please Click On The Browse Button To Select A Directory On The PC" Then
                 GoTo NO2
             End If
 
-            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+            If sPairSPDir = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
                 GoTo NO2
             End If
 
@@ -257,7 +247,7 @@ NO1:
             Me.Label2.Text = " "
             Me.Label3.Text = " "
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+            If SregoCETPx1.PullFileEx(sPairSPDir, sPairPCDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync From Device Completed Successfully.")
@@ -273,7 +263,7 @@ NO1:
 
             Me.List1.Items.Add("")
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+            If SregoCETPx1.PushFileEx(sPairPCDir & "\*.*", sPairSPDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync To Device Completed Successfully.")
@@ -290,9 +280,9 @@ NO1:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                For I = Ctr To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If
@@ -304,36 +294,36 @@ NO1:
 ' Start of saved pair 3, reached the same way from pair 2.
 NO2:
             System.Windows.Forms.Application.DoEvents()
-            Stamp = PCDir3
+            PCLine = Nothing
             FileClose(1)
             FileOpen(1, GetPath() & "\PCDir3.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp = LineInput(1)
+                PCLine = LineInput(1)
             Loop
 
-            sStmp1 = Replace(Stamp, Chr(34), "")
+            sPairPCDir = Replace(PCLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            Stamp2 = SPVDir3
+            SPLine = Nothing
             FileClose(1)
 
             FileOpen(1, GetPath() & "\spdir3.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp2 = LineInput(1)
+                SPLine = LineInput(1)
             Loop
 
-            sStmp2 = Replace(Stamp2, Chr(34), "")
+            sPairSPDir = Replace(SPLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+            If sPairPCDir = "Please Click On The Browse Button To Select A Directory On The PC" Then
                 GoTo NO3
             End If
 
-            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+            If sPairSPDir = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
                 GoTo NO3
             End If
 
@@ -342,7 +332,7 @@ NO2:
             Me.Label2.Text = " "
             Me.Label3.Text = " "
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+            If SregoCETPx1.PullFileEx(sPairSPDir, sPairPCDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync From Device Completed Successfully.")
@@ -358,7 +348,7 @@ NO2:
 
             Me.List1.Items.Add("")
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+            If SregoCETPx1.PushFileEx(sPairPCDir & "\*.*", sPairSPDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync To Device Completed Successfully.")
@@ -375,9 +365,9 @@ NO2:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                For I = Ctr To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If
@@ -391,36 +381,36 @@ NO2:
 ' Start of saved pair 4, reached the same way from pair 3.
 NO3:
             System.Windows.Forms.Application.DoEvents()
-            Stamp = PCDir4
+            PCLine = Nothing
             FileClose(1)
             FileOpen(1, GetPath() & "\PCDir4.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp = LineInput(1)
+                PCLine = LineInput(1)
             Loop
 
-            sStmp1 = Replace(Stamp, Chr(34), "")
+            sPairPCDir = Replace(PCLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            Stamp2 = SPVDir4
+            SPLine = Nothing
             FileClose(1)
 
             FileOpen(1, GetPath() & "\spdir4.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp2 = LineInput(1)
+                SPLine = LineInput(1)
             Loop
 
-            sStmp2 = Replace(Stamp2, Chr(34), "")
+            sPairSPDir = Replace(SPLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+            If sPairPCDir = "Please Click On The Browse Button To Select A Directory On The PC" Then
                 GoTo NO4
             End If
 
-            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+            If sPairSPDir = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
                 GoTo NO4
             End If
 
@@ -429,7 +419,7 @@ NO3:
             Me.Label2.Text = " "
             Me.Label3.Text = " "
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+            If SregoCETPx1.PullFileEx(sPairSPDir, sPairPCDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync From Device Completed Successfully.")
@@ -445,7 +435,7 @@ NO3:
 
             Me.List1.Items.Add("")
             System.Windows.Forms.Application.DoEvents()
-            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+            If SregoCETPx1.PushFileEx(sPairPCDir & "\*.*", sPairSPDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync To Device Completed Successfully.")
@@ -462,9 +452,9 @@ NO3:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                For I = Ctr To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If
@@ -475,36 +465,36 @@ NO3:
 ' Start of saved pair 5, reached the same way from pair 4.
 NO4:
             System.Windows.Forms.Application.DoEvents()
-            Stamp = PCDir5
+            PCLine = Nothing
             FileClose(1)
             FileOpen(1, GetPath() & "\PCDir5.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp = LineInput(1)
+                PCLine = LineInput(1)
             Loop
 
-            sStmp1 = Replace(Stamp, Chr(34), "")
+            sPairPCDir = Replace(PCLine, ControlChars.Quote, "")
 
             FileClose(1)
 
 
-            Stamp2 = SPVDir5
+            SPLine = Nothing
             FileClose(1)
 
             FileOpen(1, GetPath() & "\spdir5.txt", OpenMode.Input)
             Do While Not EOF(1)
-                Stamp2 = LineInput(1)
+                SPLine = LineInput(1)
             Loop
 
-            sStmp2 = Replace(Stamp2, Chr(34), "")
+            sPairSPDir = Replace(SPLine, ControlChars.Quote, "")
 
             FileClose(1)
             System.Windows.Forms.Application.DoEvents()
 
-            If sStmp1 = "Please Click On The Browse Button To Select A Directory On The PC" Then
+            If sPairPCDir = "Please Click On The Browse Button To Select A Directory On The PC" Then
                 GoTo NO5
             End If
 
-            If sStmp2 = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
+            If sPairSPDir = "Please Click On The Browse Button To Select A Directory On The Smartphone" Then
                 GoTo NO5
             End If
 
@@ -514,7 +504,7 @@ NO4:
             Me.Label3.Text = " "
             System.Windows.Forms.Application.DoEvents()
 
-            If SregoCETPx1.PullFileEx(sStmp2, sStmp1, "/d") Then
+            If SregoCETPx1.PullFileEx(sPairSPDir, sPairPCDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync From Device Completed Successfully.")
@@ -531,7 +521,7 @@ NO4:
             Me.List1.Items.Add("")
             System.Windows.Forms.Application.DoEvents()
 
-            If SregoCETPx1.PushFileEx(sStmp1 & "\*.*", sStmp2, "/d") Then
+            If SregoCETPx1.PushFileEx(sPairPCDir & "\*.*", sPairSPDir, "/d") Then
                 System.Windows.Forms.Application.DoEvents()
 
                 Me.List1.Items.Add("File Sync To Device Completed Successfully.")
@@ -549,9 +539,9 @@ NO4:
             If chkLogSync.CheckState = CheckState.Checked Then
                 iFilePC = FreeFile()
                 FileOpen(iFilePC, GetPath() & "\sync.log", OpenMode.Append)
-                For Btn = Ctr To List1.Items.Count - 1
-                    WriteLine(iFilePC, GetItemString(List1, Btn))
-                Next Btn
+                For I = Ctr To List1.Items.Count - 1
+                    WriteLine(iFilePC, GetItemString(List1, I))
+                Next I
                 FileClose(iFilePC)
                 Ctr = List1.Items.Count
             End If

@@ -40,20 +40,20 @@ Partial Friend Class Form1
 
 
 		Dim DirectorySource As String
-		Dim ret As String
+		Dim DeviceDir As String
 		Dim I As Short
 		Dim Log As Short
 		Dim DirectoryTarget As String
 		List1.Items.Clear()
-		ret = frmDirectories.DefInstance.txtSPVpath1.Text
+		DeviceDir = frmDirectories.DefInstance.txtSPVpath1.Text
 		DirectoryTarget = frmDirectories.DefInstance.txtpcdir1.Text
 		
 		' Avoids a doubled separator for the device root. "\" becomes "\*.*", while "\My
 		' Documents" becomes "\My Documents\*.*".
-		If ret = "\" Then
-			DirectorySource = ret & "*.*"
+		If DeviceDir = "\" Then
+			DirectorySource = DeviceDir & "*.*"
 		Else
-			DirectorySource = ret & "\" & "*.*"
+			DirectorySource = DeviceDir & "\" & "*.*"
 		End If
 		
 		
@@ -81,7 +81,7 @@ Partial Friend Class Form1
 
 		' This is the reverse direction. The PC folder is the source pattern and the device folder
 		' is the target, with the same "/d" switch as the pull.
-		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", ret,  "/d") = True Then
+		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", DeviceDir,  "/d") = True Then
 			System.Windows.Forms.Application.DoEvents()
 			List1.Items.Add("File Sync To Device Completed Successfully.")
 			Label3.Text = "File Sync To Device Completed Successfully."
@@ -114,19 +114,19 @@ ProgressBar.Value = 0
 	Private Sub SyncDir2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles SyncDir2.Click
 
 		Dim DirectorySource As String
-		Dim ret As String
+		Dim DeviceDir As String
 		Dim I As Short
 		Dim Log As Short
 		Dim DirectoryTarget As String
 		List1.Items.Clear()
-		ret = frmDirectories.DefInstance.txtSPVpath2.Text
+		DeviceDir = frmDirectories.DefInstance.txtSPVpath2.Text
 
 		DirectoryTarget = frmDirectories.DefInstance.txtPCdir2.Text
 
-		If ret = "\" Then
-			DirectorySource = ret & "*.*"
+		If DeviceDir = "\" Then
+			DirectorySource = DeviceDir & "*.*"
 		Else
-			DirectorySource = ret & "\" & "*.*"
+			DirectorySource = DeviceDir & "\" & "*.*"
 		End If
 
 		System.Windows.Forms.Application.DoEvents()
@@ -145,7 +145,7 @@ ProgressBar.Value = 0
 		End If
 		List1.Items.Add("")
 
-		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", ret, "/d") = True Then
+		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", DeviceDir, "/d") = True Then
 			System.Windows.Forms.Application.DoEvents()
 			List1.Items.Add("File Sync To Device Completed Successfully.")
 			Label3.Text = "File Sync To Device Completed Successfully."
@@ -176,18 +176,18 @@ ProgressBar.Value = 0
 
 
 		Dim DirectorySource As String
-		Dim ret As String
+		Dim DeviceDir As String
 		Dim I As Short
 		Dim Log As Short
 		Dim DirectoryTarget As String
 		List1.Items.Clear()
-		ret = frmDirectories.DefInstance.txtSPVpath3.Text
+		DeviceDir = frmDirectories.DefInstance.txtSPVpath3.Text
 		DirectoryTarget = frmDirectories.DefInstance.txtPCdir3.Text
 
-		If ret = "\" Then
-			DirectorySource = ret & "*.*"
+		If DeviceDir = "\" Then
+			DirectorySource = DeviceDir & "*.*"
 		Else
-			DirectorySource = ret & "\" & "*.*"
+			DirectorySource = DeviceDir & "\" & "*.*"
 		End If
 
 		System.Windows.Forms.Application.DoEvents()
@@ -206,7 +206,7 @@ ProgressBar.Value = 0
 		End If
 		List1.Items.Add("")
 
-		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", ret, "/d") = True Then
+		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", DeviceDir, "/d") = True Then
 			System.Windows.Forms.Application.DoEvents()
 			List1.Items.Add("File Sync To Device Completed Successfully.")
 			Label3.Text = "File Sync To Device Completed Successfully."
@@ -237,18 +237,18 @@ ProgressBar.Value = 0
 
 
 		Dim DirectorySource As String
-		Dim ret As String
+		Dim DeviceDir As String
 		Dim I As Short
 		Dim Log As Short
 		Dim DirectoryTarget As String
 		List1.Items.Clear()
-		ret = frmDirectories.DefInstance.txtSPVpath4.Text
+		DeviceDir = frmDirectories.DefInstance.txtSPVpath4.Text
 		DirectoryTarget = frmDirectories.DefInstance.txtPCdir4.Text
 		
-		If ret = "\" Then
-			DirectorySource = ret & "*.*"
+		If DeviceDir = "\" Then
+			DirectorySource = DeviceDir & "*.*"
 		Else
-			DirectorySource = ret & "\" & "*.*"
+			DirectorySource = DeviceDir & "\" & "*.*"
 		End If
 
 		
@@ -269,7 +269,7 @@ ProgressBar.Value = 0
 			List1.Items.Add("No files To Copy From The Device")
 		End If
 		List1.Items.Add("")
-		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", ret, "/d") = True Then
+		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", DeviceDir, "/d") = True Then
 			System.Windows.Forms.Application.DoEvents()
 			List1.Items.Add("File Sync To Device Completed Successfully.")
 			Label3.Text = "File Sync To Device Completed Successfully."
@@ -302,18 +302,18 @@ ProgressBar.Value = 0
 
 
 		Dim DirectorySource As String
-		Dim ret As String
+		Dim DeviceDir As String
 		Dim I As Short
 		Dim Log As Short
 		Dim DirectoryTarget As String
 		List1.Items.Clear()
-		ret = frmDirectories.DefInstance.txtSPVpath5.Text
+		DeviceDir = frmDirectories.DefInstance.txtSPVpath5.Text
 		DirectoryTarget = frmDirectories.DefInstance.txtPCdir5.Text
 		
-		If ret = "\" Then
-			DirectorySource = ret & "*.*"
+		If DeviceDir = "\" Then
+			DirectorySource = DeviceDir & "*.*"
 		Else
-			DirectorySource = ret & "\" & "*.*"
+			DirectorySource = DeviceDir & "\" & "*.*"
 		End If
 		
 
@@ -333,7 +333,7 @@ ProgressBar.Value = 0
 			List1.Items.Add("No files To Copy From The Device")
 		End If
 		List1.Items.Add("")
-		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", ret, "/d") = True Then
+		If SregoCETPx1.PushFileEx(DirectoryTarget & "\*.*", DeviceDir, "/d") = True Then
 			System.Windows.Forms.Application.DoEvents()
 			List1.Items.Add("File Sync To Device Completed Successfully.")
 			Label3.Text = "File Sync To Device Completed Successfully."
@@ -390,7 +390,6 @@ ProgressBar.Value = 0
 		
 		TextStr = txtPCDir.Text
 		
-		txtPCDir.Text = TextStr
 		FileOpen(1, VB6.GetPath & "\PCDir.txt", OpenMode.Output)
 		' WriteLine stores the text in quotes and Input below removes them, so the box is set back
 		' to the stored value.
@@ -410,8 +409,6 @@ ProgressBar.Value = 0
 		Dim Line As Object
 		
 		FileClose(1)
-		Dim TextStr As String = txtSPVpath.Text
-		txtSPVpath.Text = TextStr
 		FileOpen(1, VB6.GetPath & "\SPDir.txt", OpenMode.Output)
 		WriteLine(1, txtSPVpath.Text)
 		FileClose(1)

@@ -76,7 +76,7 @@ Partial Friend Class Form1
 	End Sub
 	
 	Public Sub About_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles About.Click
-        MsgBox("Contoso Ledger Tool" & Chr(169) & " Version 1.0.1" & Chr(13) & "Copyright" & Chr(169) & " Contoso Ledger (CL) 2003")
+        MsgBox("Contoso Ledger Tool" & Chr(169) & " Version 1.0.1" & vbCr & "Copyright" & Chr(169) & " Contoso Ledger (CL) 2003")
 	End Sub
 	
 	Private Sub chkLogSync_CheckStateChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles chkLogSync.CheckStateChanged
@@ -101,8 +101,7 @@ Partial Friend Class Form1
 	End Sub
 	
 	Private Sub Command4_Click()
-		Dim sFolder As String
-		sFolder = BrowseForFolder(DefInstance)
+		BrowseForFolder(DefInstance)
 	End Sub
 	
 	Public Sub Exit_Renamed_Popup(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Exit_Renamed.Popup
