@@ -10,25 +10,20 @@ Friend Class frmSphoneDir
 	
 	Private Sub cmdBrowseSphone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseSphone.Click
         Dim filename As Object
-        Dim lAttributes As Object
+        Dim lCount As Object
         Dim Path As String
         Dim i As Integer
-        Dim lastslash As String
-        Dim TempPath As String
         Dim Attr As Object
 
         Try
-            lastslash = Replace(lstFiles.Text, "\\", "\")
             Path = "*.*"
-
-            TempPath = Replace(Path, "\\", "\")
 
             ' get a directory listing
             lstFiles.Items.Clear()
-            ' GetFileList fills parallel arrays of names and attribute values, and lAttributes
-            ' holds the entry count. Only entries whose attribute value is 0 are listed.
-            If (SregoCETPx1.GetFileList(Path, filename, Attr, lAttributes) = True) Then
-                For i = 0 To lAttributes - 1
+            ' GetFileList fills parallel arrays of names and attribute values, and lCount holds
+            ' the entry count. Only entries whose attribute value is 0 are listed.
+            If (SregoCETPx1.GetFileList(Path, filename, Attr, lCount) = True) Then
+                For i = 0 To lCount - 1
                     If Attr(i) = 0 Then
                         lstFiles.Items.Add(filename(i))
                     End If
@@ -54,15 +49,14 @@ Friend Class frmSphoneDir
 	End Sub
 	
 	Private Sub lstFiles_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.SelectedIndexChanged
-        Dim lastslash As String
+        Dim SelectedDir As String
 
         Dim filename As Object
         Dim currdirectory As Object
-        Dim lAttributes As Object
+        Dim lCount As Object
         Dim i As Integer
-        Dim lastslash2 As String
-        Dim path As Object
-        Dim Tempmm As Object
+        Dim ListDir As String
+        Dim Line As Object
 
         ' Only a device folder, a path from its root, is opened and saved: not the blank entry,
         ' the connection messages, nor the empty selection that clearing the list leaves.
@@ -72,20 +66,20 @@ Friend Class frmSphoneDir
         ' its txtSPVpath.
         Dim mainform As Form1 = Me.Owner
 
-        lastslash = Replace(lstFiles.Text, "\\", "\")
+        SelectedDir = Replace(lstFiles.Text, "\\", "\")
 
-        txtSphonePath.Text = Replace(lastslash, "\\", "\")
+        txtSphonePath.Text = Replace(SelectedDir, "\\", "\")
         mainform.txtSPVpath.Text = txtSphonePath.Text
 
-        mainform.txtSPVpath.Text = lastslash
+        mainform.txtSPVpath.Text = SelectedDir
 
-        lastslash2 = Replace(txtSphonePath.Text, "\\", "\")
+        ListDir = Replace(txtSphonePath.Text, "\\", "\")
 
         lstFiles.Items.Clear()
         ' The selected entry becomes the folder to list, so "\My Documents" is listed as "\My
         ' Documents\*.*".
-        If (SregoCETPx1.GetFileList(lastslash2 & "\*.*", filename, currdirectory, lAttributes) = True) Then
-            For i = 0 To lAttributes - 1
+        If (SregoCETPx1.GetFileList(ListDir & "\*.*", filename, currdirectory, lCount) = True) Then
+            For i = 0 To lCount - 1
                 If currdirectory(i) = 0 Then
                     lstFiles.Items.Add(filename(i))
                 End If
@@ -100,8 +94,7 @@ Friend Class frmSphoneDir
 
         ' File number 1 is closed first so the FileOpen below does not fail if it is still open.
         FileClose(1)
-        path = txtSphonePath.Text
-        mainform.txtSPVpath.Text = path
+        mainform.txtSPVpath.Text = txtSphonePath.Text
 
         ' The path is saved to SPDir.txt under VB6.GetPath. WriteLine quotes it and Input strips
         ' the quotes, so the text read back matches what was written.
@@ -110,20 +103,18 @@ Friend Class frmSphoneDir
         FileClose(1)
 
         FileOpen(1, VB6.GetPath & "\SPDir.txt", OpenMode.Input)
-        Input(1, Tempmm)
+        Input(1, Line)
         FileClose(1)
-        mainform.txtSPVpath.Text = Tempmm
+        mainform.txtSPVpath.Text = Line
 
 	End Sub
 	
 	Private Sub cmdUp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUp.Click
         Dim filename As Object
-        Dim lAttributes As Object
+        Dim lCount As Object
         Dim Path As String
         Dim nAttr As Object
         Dim i As Integer
-        Dim LastLen As Object
-        Dim stemp1 As Object
         Dim newLen As Object
         Dim TempPath As String
 
@@ -143,12 +134,11 @@ Friend Class frmSphoneDir
         mainform.txtSPVpath.Text = txtSphonePath.Text
 
         lstFiles.Items.Clear()
-        Path = TempPath
         Path = Replace(TempPath, "\\", "\")
 
         ' Path already ends with "\", so "*.*" is appended directly.
-        If (SregoCETPx1.GetFileList(Path & "*.*", filename, nAttr, lAttributes) = True) Then
-            For i = 0 To lAttributes - 1
+        If (SregoCETPx1.GetFileList(Path & "*.*", filename, nAttr, lCount) = True) Then
+            For i = 0 To lCount - 1
                 If nAttr(i) = 0 Then
                     lstFiles.Items.Add(filename(i))
 
@@ -168,12 +158,10 @@ Friend Class frmSphoneDir
             cmdUp.Enabled = False
         Else
             cmdUp.Enabled = True
-            stemp1 = TempPath
 
             ' The trailing "\" is dropped, so "\My Documents\" becomes "\My Documents". The next
             ' Up then finds the earlier slash.
-            LastLen = Len(stemp1)
-            newLen = LastLen - 1
+            newLen = Len(TempPath) - 1
             txtSphonePath.Text = VB.Left(TempPath, newLen)
             mainform.txtSPVpath.Text = VB.Left(TempPath, newLen)
 
@@ -183,8 +171,6 @@ Friend Class frmSphoneDir
 	End Sub
 	
 	Private Sub frmSphoneDir_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		Dim Cancel As Short = eventArgs.Cancel
-		eventArgs.Cancel = Cancel
 	End Sub
 	Public Sub New()
 		MyBase.New()

@@ -46,29 +46,24 @@ Friend Class frmSphonedir2
 	End Sub
 	
 	Private Sub cmdBrowseSphone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseSphone.Click
-		Dim strPath As String
 		Dim strRoot As String
-		Dim strPOolFiles_aryName As Object
+		Dim aryFileNames As Object
 		Dim intItemCount As Object
-		Dim strPOol_aryIsDir As Object
+		Dim aryIsDir As Object
 		Dim lCntr As Integer
 		Dim message As System.Exception
 		
 		Try
 			
-			strPath = Replace(lstFiles.Text, "\\", "\")
-			
 			strRoot = "*.*"
-			
-			strPath = Replace(strRoot, "\\", "\")
 			
 			lstFiles.Items.Clear()
 			
-			If SregoCETPx1.GetFileList(strRoot, strPOolFiles_aryName, strPOol_aryIsDir, intItemCount) Then
+			If SregoCETPx1.GetFileList(strRoot, aryFileNames, aryIsDir, intItemCount) Then
 				
 				For lCntr = 0 To intItemCount - 1
-					If (strPOol_aryIsDir(lCntr)) = 0 Then
-						lstFiles.Items.Add((strPOolFiles_aryName(lCntr)))
+					If (aryIsDir(lCntr)) = 0 Then
+						lstFiles.Items.Add((aryFileNames(lCntr)))
 					End If
 				Next lCntr
 				lstFiles.Items.Add("")
@@ -112,11 +107,10 @@ Friend Class frmSphonedir2
 		
 		Dim strPath As String
 		Dim strRoot As String
-		Dim strPOolFiles_aryName As Object
+		Dim aryFileNames As Object
 		Dim intItemCount As Object
-		Dim strPOol_aryIsDir As Object
+		Dim aryIsDir As Object
 		Dim lCntr As Integer
-		Dim PathSave As Object
 		Dim PathRetrieve As Object
 		
 		strPath = Replace(lstFiles.Text, "\\", "\")
@@ -131,11 +125,11 @@ Friend Class frmSphonedir2
 		
 		lstFiles.Items.Clear()
 		
-		If SregoCETPx1.GetFileList(strRoot & "\*.*", strPOolFiles_aryName, strPOol_aryIsDir, intItemCount) Then
+		If SregoCETPx1.GetFileList(strRoot & "\*.*", aryFileNames, aryIsDir, intItemCount) Then
 
 			For lCntr = 0 To intItemCount - 1
-				If (strPOol_aryIsDir(lCntr)) = 0 Then
-					lstFiles.Items.Add((strPOolFiles_aryName(lCntr)))
+				If (aryIsDir(lCntr)) = 0 Then
+					lstFiles.Items.Add((aryFileNames(lCntr)))
 				End If
 			Next lCntr
 			lstFiles.Items.Add("")
@@ -148,8 +142,7 @@ Friend Class frmSphonedir2
 		
 		'this writes the saved directory to file
 		FileClose(1)
-		PathSave = txtSphonePath.Text
-		frmDirectories.DefInstance.txtSPVpath1.Text = PathSave
+		frmDirectories.DefInstance.txtSPVpath1.Text = txtSphonePath.Text
 		' File number 1 is closed first so this open cannot fail on a handle left open by an
 		' earlier call.
 		FileOpen(1, VB6.GetPath & "\SPDir1.txt", OpenMode.Output)
@@ -172,9 +165,9 @@ Friend Class frmSphonedir2
 		Dim strPosition As Object
 		Dim strPath As String
 		
-		Dim strPOolFiles_aryName As Object
+		Dim aryFileNames As Object
 		Dim intItemCount As Object
-		Dim strPOol_aryIsDir As Object
+		Dim aryIsDir As Object
 		Dim lCntr As Integer
 		Dim strRoot As String
 		
@@ -191,16 +184,15 @@ Friend Class frmSphonedir2
 		
 		lstFiles.Items.Clear()
 		
-		strRoot = strPath
 		strRoot = Replace(strPath, "\\", "\")
 		
 		' strPath still ends in a backslash here, so "*.*" is appended without a separator, unlike
 		' the double-click listing.
-		If SregoCETPx1.GetFileList((strRoot & "*.*"), strPOolFiles_aryName, strPOol_aryIsDir, intItemCount) Then
+		If SregoCETPx1.GetFileList((strRoot & "*.*"), aryFileNames, aryIsDir, intItemCount) Then
 			
 			For lCntr = 0 To intItemCount - 1
-				If (strPOol_aryIsDir(lCntr)) = 0 Then
-					lstFiles.Items.Add((strPOolFiles_aryName(lCntr)))
+				If (aryIsDir(lCntr)) = 0 Then
+					lstFiles.Items.Add((aryFileNames(lCntr)))
 				End If
 			Next lCntr
 			lstFiles.Items.Add("")
@@ -219,15 +211,11 @@ Friend Class frmSphonedir2
 		Else
 			cmdUp.Enabled = True
 			
-			Dim y As Object
-			Dim strValue As Object
-			strValue = strPath
-			y = Len(strValue)
 			Dim strStringPosition As Object
 			' Drops the trailing backslash kept above. For example, "\Storage\" has length 9, so 8
 			' characters give "\Storage". The root "\" is handled by the branches above and stays
 			' as it is.
-			strStringPosition = y - 1
+			strStringPosition = Len(strPath) - 1
 			
 			txtSphonePath.Text = Microsoft.VisualBasic.Left(strPath, CInt(strStringPosition))
 			frmDirectories.DefInstance.txtSPVpath1.Text = Microsoft.VisualBasic.Left(strPath, CInt(strStringPosition))
@@ -235,11 +223,9 @@ Friend Class frmSphonedir2
 	End Sub
 	
 	Private Sub frmSphonedir2_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		Dim Cancel As Short = eventArgs.Cancel
 		' Runs on every close, including Save And Close, so the directories window is always
 		' usable again.
 		frmDirectories.DefInstance.Enabled = True
-		eventArgs.Cancel = Cancel
 	End Sub
 	
 	Private Sub lstFiles_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lstFiles.SelectedIndexChanged

@@ -51,15 +51,12 @@ Friend Class frmSphonedir3
 		Try
 			Dim strFiles As Object
 			Dim strFilters As String
-			Dim strFilename As String
 			Dim lngFileType As Object
 			Dim lngFileCount As Object
 			Dim j As Integer
 			
 			
-			strFilters = Replace(lstFiles.Text, "\\", "\")
 			strFilters = "*.*"
-			strFilename = Replace(strFilters, "\\", "\")
 			lstFiles.Items.Clear() 'erase lstFiles
 			
 			' Lists the device root. Any exception from the control ends in the connection message
@@ -103,7 +100,6 @@ Friend Class frmSphonedir3
 		Dim lngFileCount As Object
 		Dim j As Integer
 		Dim strtext As Object
-		Dim strSphone_Path As Object
 		
 		strDir = lstFiles.Text
 		strDir = Replace(strDir, "\\", "\")
@@ -128,8 +124,7 @@ Friend Class frmSphonedir3
 		' Start a New File for writing
 		
 		FileClose(1)
-		strSphone_Path = txtSphonePath.Text
-        frmDirectories.DefInstance.txtSPVpath2.Text = strSphone_Path
+        frmDirectories.DefInstance.txtSPVpath2.Text = txtSphonePath.Text
 		FileOpen(1, GetPath & "\SPDir2.txt", OpenMode.Output)
         WriteLine(1, frmDirectories.DefInstance.txtSPVpath2.Text)
 		FileClose(1)
@@ -145,32 +140,29 @@ Friend Class frmSphonedir3
 	End Sub
 	
 	Private Sub cmdUp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUp.Click
-		Dim strVar1 As String
-		Dim strFilename As String
-		Dim strVar3 As Object
-		Dim strVar4 As String
+		Dim strFolder As String
+		Dim strParent As String
+		Dim varSlash As Object
+		Dim strListDir As String
 		Dim strFiles As Object
-		Dim X As Object
-		Dim A As Object
-		Dim strVar5 As Object
+		Dim varNewLen As Object
 		Dim lngFileType As Object
 		Dim lngFileCount As Object
 		Dim j As Integer
 		
-		strVar1 = txtSphonePath.Text
+		strFolder = txtSphonePath.Text
 		
 		' Worked example: for "\Storage\My Documents" the last backslash is at position 9, so Left
 		' keeps "\Storage\". With no backslash InStrRev returns 0 and the path becomes "", which
 		' disables Up below.
-		strVar3 = InStrRev(strVar1, "\")
-		strFilename = Strings.Left(strVar1, (strVar3))
-		txtSphonePath.Text = strFilename
+		varSlash = InStrRev(strFolder, "\")
+		strParent = Strings.Left(strFolder, (varSlash))
+		txtSphonePath.Text = strParent
         frmDirectories.DefInstance.txtSPVpath2.Text = txtSphonePath.Text
 		lstFiles.Items.Clear() 'erase lstFiles
-		strVar4 = strFilename
-		strVar4 = Replace(strFilename, "\\", "\")
+		strListDir = Replace(strParent, "\\", "\")
 		' The kept path already ends in a backslash, so "*.*" is appended directly.
-		If SregoCETPx1.GetFileList(strVar4 & "*.*", strFiles, lngFileType, lngFileCount) Then
+		If SregoCETPx1.GetFileList(strListDir & "*.*", strFiles, lngFileType, lngFileCount) Then
 			For j = 0 To lngFileCount - 1
 				If lngFileType(j) = 0 Then
 					lstFiles.Items.Add(strFiles(j))
@@ -193,18 +185,14 @@ Friend Class frmSphonedir3
 			
 			' Drops the trailing backslash so the stored path matches the form used elsewhere,
 			' e.g. "\Storage\" (length 9) becomes "\Storage".
-			strVar5 = strFilename
-			X = Len(strVar5)
-			A = X - 1
-			txtSphonePath.Text = Strings.Left(strFilename, A)
-            frmDirectories.DefInstance.txtSPVpath2.Text = Strings.Left(strFilename, A)
+			varNewLen = Len(strParent) - 1
+			txtSphonePath.Text = Strings.Left(strParent, varNewLen)
+            frmDirectories.DefInstance.txtSPVpath2.Text = Strings.Left(strParent, varNewLen)
 		End If
 	End Sub
 	
 	Private Sub frmSphonedir3_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		Dim Cancel As Short = eventArgs.Cancel
 		' The main directories window is enabled again whenever this dialog closes.
 		frmDirectories.DefInstance.Enabled = True
-        eventArgs.Cancel = Cancel
 	End Sub
 End Class

@@ -51,27 +51,21 @@ Partial Friend Class frmSphonedir4
 	Private Sub cmdBrowseSphone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseSphone.Click
 		
 		Dim cnt As Object
-		Dim lastlet As String
+		Dim Pattern As String
 		Dim iArray As Object
 		Dim i As Integer
 		Dim oArray As Object
-		Dim pcpath As String
-		Dim tmppctxt As String
 		
 		' Any runtime error, including one from the device control, ends in the connection
 		' message.
 		On Error GoTo err_path
 		
-		pcpath = Replace(lstFiles.Text, "\\", "\")
-		
 		' get smartphone data
-		lastlet = "*.*"
-		
-		tmppctxt = Replace(lastlet, "\\", "\")
+		Pattern = "*.*"
 		
 		lstFiles.Items.Clear()
 		
-		If SregoCETPx1.GetFileList(lastlet, oArray, iArray, cnt) Then
+		If SregoCETPx1.GetFileList(Pattern, oArray, iArray, cnt) Then
 			For i = 0 To CInt(cnt - 1)
 				' Only entries whose iArray flag is 0 are listed. A count of 0 adds nothing but
 				' the blank entry.
@@ -106,10 +100,9 @@ err_path:
 	
 	Private Sub lstFiles_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.SelectedIndexChanged
 
-        Dim pcpath As String
-        Dim tmppctxt As String
+        Dim SelectedDir As String
+        Dim ListDir As String
         Dim cnt As Object
-        Dim getstring As Object
         Dim filestring As Object
         Dim iArray As Object
         Dim i As Integer
@@ -121,17 +114,17 @@ err_path:
 		If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
 		cmdUp.Enabled = True
 		
-		pcpath = Replace(lstFiles.Text, "\\", "\")
-		txtSphonePath.Text = Replace(pcpath, "\\", "\")
+		SelectedDir = Replace(lstFiles.Text, "\\", "\")
+		txtSphonePath.Text = Replace(SelectedDir, "\\", "\")
 		
 		frmDirectories.DefInstance.txtSPVpath3.Text = txtSphonePath.Text
 		
-		tmppctxt = Replace(txtSphonePath.Text, "\\", "\")
+		ListDir = Replace(txtSphonePath.Text, "\\", "\")
 		
 		lstFiles.Items.Clear()
 		
 		' The selected entry is used as the folder to open.
-		If SregoCETPx1.GetFileList(tmppctxt & "\*.*", oArray, iArray, cnt) Then
+		If SregoCETPx1.GetFileList(ListDir & "\*.*", oArray, iArray, cnt) Then
 			For i = 0 To CInt(cnt - 1)
 				If iArray(i) = 0 Then
 					lstFiles.Items.Add(oArray(i))
@@ -152,9 +145,7 @@ err_path:
 		
 		
 		
-		getstring = txtSphonePath.Text
-		
-		frmDirectories.DefInstance.txtSPVpath3.Text = getstring
+		frmDirectories.DefInstance.txtSPVpath3.Text = txtSphonePath.Text
 		
 		' WriteLine stores the path in quotes and Input strips them on reading. txtSPVpath3 ends
 		' up holding the value as read back from SPDir3.txt.
@@ -183,25 +174,23 @@ err_path:
         Dim iArray As Object
         Dim i As Integer
         Dim oArray As Object
-        Dim pc_path As String
-        Dim new_pc_path As String
-        Dim pc_len As Object
-        Dim lnk As String
+        Dim CurPath As String
+        Dim ParentPath As String
+        Dim ListDir As String
 
-        pc_path = txtSphonePath.Text
+        CurPath = txtSphonePath.Text
         ' The path keeps everything up to and including its last backslash, so "\Storage\Music"
         ' gives 9 and becomes "\Storage\". A path with no backslash gives 0 and becomes empty.
-        lEnd = InStrRev(pc_path, "\")
-        new_pc_path = Microsoft.VisualBasic.Left(pc_path, lEnd)
+        lEnd = InStrRev(CurPath, "\")
+        ParentPath = Microsoft.VisualBasic.Left(CurPath, lEnd)
 
-        txtSphonePath.Text = new_pc_path
+        txtSphonePath.Text = ParentPath
         frmDirectories.DefInstance.txtSPVpath3.Text = txtSphonePath.Text
 
         lstFiles.Items.Clear()
-        lnk = new_pc_path
-        lnk = Replace(new_pc_path, "\\", "\")
+        ListDir = Replace(ParentPath, "\\", "\")
         ' No separator is added before "*.*" because the trimmed path already ends in a backslash.
-        If SregoCETPx1.GetFileList(lnk & "*.*", oArray, iArray, cnt) Then
+        If SregoCETPx1.GetFileList(ListDir & "*.*", oArray, iArray, cnt) Then
             For i = 0 To CInt(cnt - 1)
                 If iArray(i) = 0 Then
                     lstFiles.Items.Add(oArray(i))
@@ -223,14 +212,12 @@ err_path:
             cmdUp.Enabled = False
         Else
             cmdUp.Enabled = True
-            pc_len = new_pc_path
-            lEnd = Len(pc_len)
             ' This drops that trailing backslash for display, so "\Storage\" shows as "\Storage".
             ' The next Up then finds the backslash at position 1, leaves "\", and disables the
             ' button.
-            lLen = lEnd - 1
-            txtSphonePath.Text = Microsoft.VisualBasic.Left(new_pc_path, lLen)
-            frmDirectories.DefInstance.txtSPVpath3.Text = Microsoft.VisualBasic.Left(new_pc_path, lLen)
+            lLen = Len(ParentPath) - 1
+            txtSphonePath.Text = Microsoft.VisualBasic.Left(ParentPath, lLen)
+            frmDirectories.DefInstance.txtSPVpath3.Text = Microsoft.VisualBasic.Left(ParentPath, lLen)
         End If
 
 
@@ -238,12 +225,6 @@ err_path:
 
 
     Private Sub frmSphonedir4_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		' Cancel is written back unchanged, so this handler never stops the window from closing.
-		Dim Cancel As Short = eventArgs.Cancel
-		
-
 		frmDirectories.DefInstance.Enabled = True
-		
-		eventArgs.Cancel = Cancel
 	End Sub
 End Class

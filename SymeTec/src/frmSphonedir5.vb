@@ -10,22 +10,15 @@ Friend Class frmSphonedir5
 	End Sub
 	Private Sub cmdBrowseSphone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseSphone.Click
 		
-		Dim LFConSPDir As Object
 		Dim sPath As String
 		Dim vFiles As Object
 		Dim vAttr As Object
 		Dim vNumFiles As Object
 		
 		Dim nCounter As Integer
-		Dim strPath As String
-		Dim strPath2 As String
 		
 		Try
-			' Change double backslash to single backslash.
-			strPath = Replace(lstFiles.Text, "\\", "\")
 			sPath = "*.*"
-			' Change double backslash to single backslash.
-			strPath2 = Replace(sPath, "\\", "\")
 			
 			lstFiles.Items.Clear()
 			' Only entries whose attribute value is exactly 0 are listed, and a blank entry is
@@ -65,8 +58,6 @@ Friend Class frmSphonedir5
 	
 	Private Sub lstFiles_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles lstFiles.SelectedIndexChanged
 		
-		Dim LFConSPDir As Object
-		Dim sPath As String
 		Dim vFiles As Object
 		Dim vAttr As Object
 		Dim vNumFiles As Object
@@ -109,10 +100,7 @@ Friend Class frmSphonedir5
 		' number.
 		FileSystem.FileClose(1)
 		
-		'UPGRADE_WARNING: Couldn't resolve default property of object LFConSPDir. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6A50421D-15FE-4896-8A1B-2EC21E9037B2"'
-		LFConSPDir = txtSphonePath.Text
-		
-		frmDirectories.DefInstance.txtSPVpath4.Text = LFConSPDir
+		frmDirectories.DefInstance.txtSPVpath4.Text = txtSphonePath.Text
 		
 		' The path is saved on every selection. Save And Close only closes the form.
 		FileSystem.FileOpen(1, VB6.GetPath & "\SPDir4.txt", OpenMode.Output)
@@ -123,45 +111,42 @@ Friend Class frmSphonedir5
 		' The path is read back through Input, which removes the quotes that WriteLine added. The
 		' field then shows the value as the file will give it on later reads.
 		FileSystem.FileOpen(1, VB6.GetPath & "\SPDir4.txt", OpenMode.Input)
-		Dim LFConSPDir2 As Object
+		Dim Line As Object
 		
-		FileSystem.Input(1, LFConSPDir2)
+		FileSystem.Input(1, Line)
 		FileSystem.FileClose(1)
-		frmDirectories.DefInstance.txtSPVpath4.Text = LFConSPDir2
+		frmDirectories.DefInstance.txtSPVpath4.Text = Line
 		
 		
 	End Sub
 	
 	Private Sub cmdUp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUp.Click
 		
-		Dim LFConSPDir As String
-		Dim sPath As String
+		Dim ListDir As String
 		Dim vFiles As Object
 		Dim vAttr As Object
 		Dim vNumFiles As Object
 		
 		Dim nCounter As Integer
 		Dim strPath As String
-		Dim posChar, charLen, charSub, nString As Object
-		Dim posChar2 As String
+		Dim posChar, charSub As Object
+		Dim ParentPath As String
 		
 		strPath = txtSphonePath.Text
 		' InStrRev gives the position of the last backslash, or 0 if there is none. Left keeps up
 		' to and including it: "\Storage\Docs" becomes "\Storage\", and "Storage" becomes "".
 		posChar = InStrRev(strPath, "\")
-		posChar2 = VB.Left(strPath, posChar)
-		txtSphonePath.Text = posChar2
+		ParentPath = VB.Left(strPath, posChar)
+		txtSphonePath.Text = ParentPath
 		frmDirectories.DefInstance.txtSPVpath4.Text = txtSphonePath.Text
 		
 		lstFiles.Items.Clear()
-		LFConSPDir = posChar2
-		
 		' Change double backslash to single backslash.
-		LFConSPDir = Replace(posChar2, "\\", "\")
+		ListDir = Replace(ParentPath, "\\", "\")
 		
 		' The parent keeps its trailing backslash, so only "*.*" is appended, for example
 		' "\Storage\*.*".
-		If SregoCETPx1.GetFileList(LFConSPDir & "*.*", vFiles, vAttr, vNumFiles) Then
+		If SregoCETPx1.GetFileList(ListDir & "*.*", vFiles, vAttr, vNumFiles) Then
 			For nCounter = 0 To vNumFiles - 1
 				If vAttr(nCounter) = 0 Then
 					'UPGRADE_WARNING: Add() has a new behavior. Click for more: 'ms-help://MS.VSCC.v90/dv_commoner/local/redirect.htm?keyword="6BA9B8D2-2A32-4B6E-8D36-44949974A5B4"'
@@ -185,24 +170,18 @@ Friend Class frmSphonedir5
 			cmdUp.Enabled = False
 		Else
 			cmdUp.Enabled = True
-			nString = posChar2
-			charLen = Len(nString)
 			' This drops the trailing backslash, for example "\Storage\" (9 chars) becomes
 			' "\Storage" (8), so a later selection can append "\*.*".
-			charSub = charLen - 1
-			txtSphonePath.Text = VB.Left(posChar2, charSub)
-			frmDirectories.DefInstance.txtSPVpath4.Text = VB.Left(posChar2, charSub)
+			charSub = Len(ParentPath) - 1
+			txtSphonePath.Text = VB.Left(ParentPath, charSub)
+			frmDirectories.DefInstance.txtSPVpath4.Text = VB.Left(ParentPath, charSub)
 		End If
 		
 	End Sub
 	
 	Private Sub frmSphonedir5_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-		Dim Cancel As Short = eventArgs.Cancel
-		' This form re-enables frmDirectories when it closes, whichever way it is closed. The
-		' Cancel value passes through unchanged.
+		' This form re-enables frmDirectories when it closes, whichever way it is closed.
 		frmDirectories.DefInstance.Enabled = True
-		
-		eventArgs.Cancel = Cancel
 	End Sub
 	''' <summary>
 	''' Shared default instance, created on first use of DefInstance and created again once the

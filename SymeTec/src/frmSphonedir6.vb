@@ -41,18 +41,14 @@ Friend Class frmSphonedir6
 
     Private Sub cmdBrowseSphone_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdBrowseSphone.Click
         On Error GoTo ErrHandler
-        Dim strFilePath, strFiletoFind As String
-        Dim strFileName, strAttribute, varSize As Object
+        Dim strFiletoFind As String
+        Dim strFileName, varCount, varAttribute As Object
         Dim i As Integer
-        Dim n As Object
-        Dim strTemp, Temp As String
-        Temp = Replace(lstFiles.Text, "\\", "\")
         strFiletoFind = "*.*"
-        strTemp = Replace(strFiletoFind, "\\", "\")
         lstFiles.Items.Clear()
-        If SregoCETPx1.GetFileList(strFiletoFind, strFileName, varSize, strAttribute) = True Then
-            For i = 0 To strAttribute - 1
-                If varSize(i) = 0 Then
+        If SregoCETPx1.GetFileList(strFiletoFind, strFileName, varAttribute, varCount) = True Then
+            For i = 0 To varCount - 1
+                If varAttribute(i) = 0 Then
                     lstFiles.Items.Add(strFileName(i))
                 End If
             Next
@@ -78,20 +74,19 @@ ErrHandler:
         ' the connection messages, nor the empty selection that clearing the list leaves.
         If Mid(lstFiles.Text, 1, 1) <> "\" Then Exit Sub
         cmdUp.Enabled = True
-        Dim Temp, strFilePath, strFiletoFind, strDir As String
-        Dim strFileName, strAttribute, varSize, varAttribute As Object
+        Dim SelectedDir, strDir As String
+        Dim strFileName, varCount, varAttribute As Object
         Dim i As Integer
-        Dim varLen As Object
-        Dim varNum As Object
-        Temp = Replace(lstFiles.Text, "\\", "\")
-        txtSphonePath.Text = Replace(Temp, "\\", "\")
+        Dim Line As Object
+        SelectedDir = Replace(lstFiles.Text, "\\", "\")
+        txtSphonePath.Text = Replace(SelectedDir, "\\", "\")
         frmDirectories.DefInstance.txtSPVpath5.Text = txtSphonePath.Text 'Pass to Directory Form
         strDir = Replace(txtSphonePath.Text, "\\", "\")
 
         lstFiles.Items.Clear()
-        If SregoCETPx1.GetFileList(strDir & "\*.*", strFileName, varSize, strAttribute) = True Then
-            For i = 0 To strAttribute - 1
-                If varSize(i) = 0 Then
+        If SregoCETPx1.GetFileList(strDir & "\*.*", strFileName, varAttribute, varCount) = True Then
+            For i = 0 To varCount - 1
+                If varAttribute(i) = 0 Then
                     lstFiles.Items.Add(strFileName(i))
                 End If
             Next
@@ -102,26 +97,23 @@ ErrHandler:
         End If
 
         FileClose(1) '1 is the common designator for the directory File
-        strFilePath = txtSphonePath.Text
-        frmDirectories.DefInstance.txtSPVpath5.Text = strFilePath 'Pass to Directory Form
+        frmDirectories.DefInstance.txtSPVpath5.Text = txtSphonePath.Text 'Pass to Directory Form
 
         FileOpen(1, (GetPath & "\SPDir5.txt"), OpenMode.Output) 'Open File for Output (Write)
         WriteLine(1, (frmDirectories.DefInstance.txtSPVpath5.Text)) 'Write the path to the open File.
         FileClose(1) '1 is the common designator for the directory File
 
         FileOpen(1, (GetPath & "\SPDir5.txt"), OpenMode.Input) 'Open File for Input (Read)
-        Input(1, varNum) 'Read first value in open File
+        Input(1, Line) 'Read first value in open File
         FileClose(1) '1 is the common designator for the directory File
-        frmDirectories.DefInstance.txtSPVpath5.Text = varNum 'Pass to Directory Form
+        frmDirectories.DefInstance.txtSPVpath5.Text = Line 'Pass to Directory Form
 
     End Sub
     Private Sub cmdUp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdUp.Click
-        Dim strFilePath, strFiletoFind, strDir As String
-        Dim strFileName, strAttribute, varSize As Object
+        Dim strFilePath, strDir As String
+        Dim strFileName, varCount, varAttribute As Object
         Dim i As Integer
-        Dim varLen As Object
         Dim varNum As Object
-        Dim varAttribute As Object
         strFilePath = txtSphonePath.Text
         varNum = InStrRev(strFilePath, "\", , vbBinaryCompare)
         Dim newString As String = Microsoft.VisualBasic.Left(strFilePath, varNum)
@@ -129,11 +121,10 @@ ErrHandler:
 
         frmDirectories.DefInstance.txtSPVpath5.Text = txtSphonePath.Text 'Pass to Directory Form
         lstFiles.Items.Clear()
-        strDir = newString
         strDir = Replace(newString, "\\", "\")
-        If SregoCETPx1.GetFileList(strDir & "*.*", strFileName, varSize, strAttribute) = True Then
-            For i = 0 To strAttribute - 1
-                If varSize(i) = 0 Then
+        If SregoCETPx1.GetFileList(strDir & "*.*", strFileName, varAttribute, varCount) = True Then
+            For i = 0 To varCount - 1
+                If varAttribute(i) = 0 Then
                     lstFiles.Items.Add(strFileName(i))
                 End If
             Next
@@ -149,17 +140,13 @@ ErrHandler:
             cmdUp.Enabled = False
         Else
             cmdUp.Enabled = True
-            varAttribute = newString 'C:\Folder\
-            varLen = Len(varAttribute) 'Gives length of string, -1 for index
-            varNum = varLen - 1
+            varNum = Len(newString) - 1 'Length of string, less the trailing backslash
             txtSphonePath.Text = Microsoft.VisualBasic.Left(newString, CInt(varNum))
             frmDirectories.DefInstance.txtSPVpath5.Text = Microsoft.VisualBasic.Left(newString, CInt(varNum)) 'Pass to Directory Form
 
         End If
     End Sub
     Private Sub frmSphonedir6_Closing(ByVal eventSender As System.Object, ByVal eventArgs As System.ComponentModel.CancelEventArgs) Handles MyBase.Closing
-        Dim Cancel As Short = eventArgs.Cancel
         frmDirectories.DefInstance.Enabled = True
-        eventArgs.Cancel = Cancel
     End Sub
 End Class
